@@ -1,0 +1,55 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents connectBtn As System.Windows.Forms.Button
+    Friend WithEvents Save As System.Windows.Forms.Button
+    Friend WithEvents Open_setting As System.Windows.Forms.Button
+    Friend WithEvents ComPortComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents P1_read_re As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents P1_send_re As System.Windows.Forms.TextBox
+    Friend WithEvents Main_8_5 As System.Windows.Forms.Label
+    Friend WithEvents ElevatorDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ElevatorITextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ElevatorPTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_Cmd As System.Windows.Forms.TextBox
+    Friend WithEvents Setting02TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Main_8_4 As System.Windows.Forms.Label
+    Friend WithEvents Main_8_3 As System.Windows.Forms.Label
+    Friend WithEvents Main_8_2 As System.Windows.Forms.Label
+    Friend WithEvents Main_8_1 As System.Windows.Forms.Label
+    Friend WithEvents Roll_D As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_I As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_P As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_Cmd As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_EXP_Level As System.Windows.Forms.TextBox
+    Friend WithEvents Main_7_4 As System.Windows.Forms.Label
+    Friend WithEvents Main_7_3 As System.Windows.Forms.Label
+    Friend WithEvents Main_7_2 As System.Windows.Forms.Label
+    Friend WithEvents Main_7_1 As System.Windows.Forms.Label
+    Friend WithEvents Main_7_5 As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents slide_Roll_Cmd As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Roll_I As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Roll_P As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide32 As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_D As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_I As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_P As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_Cmd As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+End Class
