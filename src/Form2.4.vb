@@ -136,9 +136,9 @@ Partial Public Class Form2
 
             For I = 0 To SLA1.GetUpperBound(0)
 
-                ' Strips the folder and ".txt": for "C:\My_setting\abc.txt" the last "\" is at 14,
-                ' Right keeps 21 - 14 = 7 chars, "abc.txt", giving "abc".
-                SP = InStrRev(saFilePathArray(I), "\")
+                ' Strips the folder and ".txt": for "C:\My_setting\abc.txt" the last separator is at
+                ' 14, Right keeps 21 - 14 = 7 chars, "abc.txt", giving "abc".
+                SP = InStrRev(saFilePathArray(I), Path.DirectorySeparatorChar)
 
                 SLA1(I) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(I), saFilePathArray(I).Length - SP), ".txt", "")
 

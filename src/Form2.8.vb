@@ -278,88 +278,88 @@ Partial Public Class Form2
     Private Sub slide32_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide32.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide15_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide15_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Cmd.MouseHover
         PictureBox29.Image = My.Resources.icon_3_1
     End Sub
-    Private Sub slide15_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide15_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Cmd.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide28_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide28_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_P.MouseHover
         PictureBox29.Image = My.Resources.icon_3_2
     End Sub
-    Private Sub slide28_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide28_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_P.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide29_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide29_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_I.MouseHover
         PictureBox29.Image = My.Resources.icon_3_3
     End Sub
-    Private Sub slide29_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide29_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_I.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide30_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide30_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_D.MouseHover
         PictureBox29.Image = My.Resources.icon_3_4
     End Sub
-    Private Sub slide30_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide30_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_D.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide26_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide26_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Comp.MouseHover
         PictureBox29.Image = My.Resources.icon_3_5
     End Sub
-    Private Sub slide26_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide26_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Comp.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide16_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide16_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Hiller.MouseHover
         PictureBox29.Image = My.Resources.icon_4_1
     End Sub
-    Private Sub slide16_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide16_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Hiller.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide17_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide17_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell.MouseHover
         PictureBox29.Image = My.Resources.icon_4_2
     End Sub
-    Private Sub slide17_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide17_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide27_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide27_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide27.MouseHover
         PictureBox29.Image = My.Resources.icon_4_3
     End Sub
-    Private Sub slide27_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide27_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide27.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide34_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide34_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Back.MouseHover
         PictureBox29.Image = My.Resources.icon_4_4
     End Sub
-    Private Sub slide34_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide34_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Back.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide25_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide25_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_Ele_Comp.MouseHover
         PictureBox29.Image = My.Resources.icon_4_5
     End Sub
-    Private Sub slide25_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide25_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_Ele_Comp.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide33_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide33_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.MouseHover
         PictureBox29.Image = My.Resources.icon_4_6
     End Sub
-    Private Sub slide33_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide33_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub slide24_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide24_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.MouseHover
         PictureBox29.Image = My.Resources.icon_4_7
     End Sub
-    Private Sub slide24_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide24_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub PictureBox3_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox3_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.MouseHover
         PictureBox29.Image = My.Resources.icon_4_8
     End Sub
-    Private Sub PictureBox3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
-    Private Sub PictureBox4_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox4_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox4.MouseHover
         PictureBox29.Image = My.Resources.icon_4_9
     End Sub
-    Private Sub PictureBox4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox4.MouseLeave
         PictureBox29.Image = Nothing
     End Sub
     Private Sub slide11_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Pit_Rate.MouseHover

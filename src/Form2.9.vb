@@ -218,10 +218,10 @@ Partial Public Class Form2
         If flg_file_exit = True Then
             Dim sfname(saFilePathArray.Length - 1) As String
             For m = 0 To sfname.GetUpperBound(0)
-                ' InStrRev gives the 1-based position of the last backslash. For example,
+                ' InStrRev gives the 1-based position of the last path separator. For example,
                 ' "C:\My_setting\hover.txt" has length 23 and its last "\" at 14, so Right(…, 9)
                 ' gives "hover.txt" and the Replace leaves "hover".
-                k = InStrRev(saFilePathArray(m), "\")
+                k = InStrRev(saFilePathArray(m), Path.DirectorySeparatorChar)
                 sfname(m) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(m), saFilePathArray(m).Length - k), ".txt", "")
                 Flg_chk_click_file = False
 
@@ -251,7 +251,7 @@ Partial Public Class Form2
             k = 0
             m = 0
             For m = 0 To sfname.GetUpperBound(0)
-                k = InStrRev(saFilePathArray(m), "\")
+                k = InStrRev(saFilePathArray(m), Path.DirectorySeparatorChar)
                 sfname(m) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(m), saFilePathArray(m).Length - k), ".txt", "")
             Next
             ' Holds the indexes of entries to remove, slots 0 to 100.
