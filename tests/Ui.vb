@@ -1,4 +1,5 @@
 Imports System.Diagnostics
+Imports System.Reflection
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -95,6 +96,16 @@ Friend Module Ui
                    action()
                    Return True
                End Function
+    End Function
+
+    ''' <summary>Raises a control's event as the mouse does, through its protected On method.</summary>
+    Sub Raise(control As Control, method As String, Optional args As EventArgs = Nothing)
+        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(args, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>The open window of the given type name that the program did not make, or Nothing.</summary>
+    Function Dialog(typeName As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = typeName AndAlso f.Visible)
     End Function
 
     ''' <summary>Closes the windows, newest first, with the main window's boxes marked as saved.</summary>
