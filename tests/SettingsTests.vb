@@ -1,0 +1,108 @@
+Public Class SettingsTests
+
+    ''' <summary>The 25 boxes in the order of the factory sets and the saved files.</summary>
+    Private Shared Function Boxes(main As Form2) As TextBox()
+        Return {main.Roll_EXP_Level, main.Setting02TextBox, main.P1_t03, main.P1_t13, main.ThrottleTrimBox, main.Back, main.Hiller, main.Bell,
+                main.P1_t24, main.Roll_Cmd, main.Roll_P, main.Roll_I, main.Roll_D, main.Roll_Ele_Comp, main.Ele_Cmd, main.ElevatorPTextBox,
+                main.ElevatorITextBox, main.ElevatorDTextBox, main.Yaw_Cmd, main.Yaw_P, main.Yaw_I, main.Yaw_D, main.Yaw_Comp, main.Piro_Opt, main.Bell_Delay}
+    End Function
+
+    Private Shared Function Values(main As Form2) As String
+        Return String.Join(",", Boxes(main).Select(Function(b) b.Text))
+    End Function
+
+    Private Shared Function FactorySet(text As String) As String
+        Return String.Join(",", text.TrimEnd(ChrW(13), ChrW(10)).Split(","c).Select(Function(v) CByte(v).ToString()))
+    End Function
+
+    <Fact>
+    Sub MainWindowOpensWithTheFirstFactorySetAndTheListLoadsTheSecond()
+        NewFolder()
+        Dim main = OpenMain()
+        Dim first = FactorySet(SYTATEC.My.Resources._default)
+        Dim second = FactorySet(SYTATEC.My.Resources.default_2)
+        Assert.NotEqual(first, second)
+        Assert.Equal(first, Values(main))
+        Assert.All(Boxes(main), Sub(b) Assert.Equal("", main.ErrorProvider1.GetError(b)))
+        Assert.True(main.color_check())
+        Assert.Equal({"default", "default_2"}, main.ComboBox2.Items.Cast(Of String)())
+        Dim pick = Sub(index As Integer) main.BeginInvoke(Sub() main.ComboBox2.SelectedIndex = index)
+        Run(Act(Sub() pick(1)), Answer(False, SYTATEC.My.Resources.En.MSBox_05_t),
+            Act(Sub() Assert.Equal(first, Values(main))),
+            Act(Sub() pick(0)), Answer(True),
+            Act(Sub() pick(1)), Answer(True),
+            Until(Function() Values(main) = second),
+            Act(Sub() Assert.All(Boxes(main), Sub(b) Assert.Equal("", main.ErrorProvider1.GetError(b)))),
+            Act(AddressOf CloseAll))
+    End Sub
+
+    <Fact>
+    Sub CheckBoxesFollowRevTxtAndClosingWritesThemBack()
+        Dim settings = NewFolder(rev:="True,False,True,False")
+        Dim main = OpenMain()
+        Assert.Equal({True, False, True, False}, {main.CheckBox1.Checked, main.CheckBox3.Checked, main.CheckBox2.Checked, main.CheckBox4.Checked})
+        main.CheckBox4.Checked = True
+        main.CheckBox1.Checked = False
+        main.Close()
+        Assert.True(main.IsDisposed)
+        Assert.Equal("False,False,True,True", File.ReadAllText(Path.Combine(settings, "MiteTor", "rev.txt")))
+    End Sub
+
+    <Fact>
+    Sub ClosingWithUnsavedEditsAsksAndNoKeepsTheWindow()
+        NewFolder()
+        Dim main = OpenMain()
+        main.Yaw_D.Text = "11"
+        Run(Act(Sub() main.BeginInvoke(New MethodInvoker(AddressOf main.Close))), Answer(False, SYTATEC.My.Resources.En.MSBox_03_t),
+            Act(Sub() Assert.False(main.IsDisposed)),
+            Act(Sub() main.BeginInvoke(New MethodInvoker(AddressOf main.Close))), Answer(True),
+            Until(Function() main.IsDisposed))
+        Assert.Equal("11", main.Yaw_D.Text)
+    End Sub
+
+    <Fact>
+    Sub SavedFileIsListedPickedAndLeavesTheListWhenDeleted()
+        Dim settings = NewFolder()
+        Dim main = OpenMain()
+        Dim saved = Path.Combine(settings, "mine.txt")
+        main.Roll_Cmd.Text = "66"
+        Dim listed = Function() main.ComboBox2.Items.Cast(Of String)().ToList()
+        Run(Click(main.Save),
+            Until(Function() Dialog("DialogForm") IsNot Nothing),
+            Act(Sub()
+                    Dim form = Dialog("DialogForm")
+                    form.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = saved
+                    Dim ok = form.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save")
+                    ok.BeginInvoke(New MethodInvoker(AddressOf ok.PerformClick))
+                End Sub),
+            Until(Function() File.Exists(saved)))
+        Assert.StartsWith("2," & vbTab & vbTab & "2," & vbTab & vbTab & "1,", File.ReadAllText(saved))
+        Assert.EndsWith("," & vbTab & vbTab & "50" & vbCrLf, File.ReadAllText(saved))
+        Raise(main.ComboBox2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Assert.Equal({"default", "default_2", "mine"}, listed())
+        main.Roll_Cmd.Text = "50"
+        Run(Act(Sub() main.BeginInvoke(Sub() main.ComboBox2.SelectedItem = "mine")), Answer(True, SYTATEC.My.Resources.En.MSBox_04_t),
+            Until(Function() main.Roll_Cmd.Text = "66"))
+        Assert.True(main.color_check())
+        File.Delete(saved)
+        Raise(main.ComboBox2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Assert.Equal({"default", "default_2"}, listed())
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Sub FirstStartRunsTheDriverInstallerOnce()
+        Dim settings = NewFolder(log:="0")
+        File.WriteAllText("CDM20600.exe", "#!/bin/sh" & vbLf & "echo run >> installed" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x CDM20600.exe").WaitForExit()
+        OpenMain()
+        CloseAll()
+        OpenMain()
+        CloseAll()
+        Run(Until(Function() File.Exists("installed")))
+        Threading.Thread.Sleep(500)
+        Assert.Equal("run" & vbLf, File.ReadAllText("installed"))
+        Assert.Equal("1", File.ReadAllText(Path.Combine(settings, "MiteTor", "log.txt")))
+    End Sub
+
+End Class
