@@ -19,7 +19,8 @@ socat pty,raw,echo=0,link=COM7 pty,raw,echo=0,link=unit-port &
 socat_pid=$!
 trap 'kill $socat_pid 2>/dev/null || true' EXIT
 while [ ! -e unit-port ]; do sleep 0.1; done
-mono "$root/stubs/unit/bin/Release/net48/unit.exe" unit-port &
+# When the unit's stand-in stops, so does its port, as when the unit is unplugged.
+(mono "$root/stubs/unit/bin/Release/net48/unit.exe" unit-port || true; kill $socat_pid 2>/dev/null) &
 
 run=(env MONO_IOMAP=all LD_LIBRARY_PATH="$work" LD_PRELOAD="$work/libftd2xx.so" mono "3G V3.0.exe")
 if [ -n "${DISPLAY:-}" ]; then "${run[@]}"; else xvfb-run -a "${run[@]}"; fi

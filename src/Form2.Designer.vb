@@ -1304,6 +1304,7 @@ Partial Class Form2
         'PictureBox3
         '
         Me.PictureBox3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBox3.Location = New System.Drawing.Point(10, 328)
         Me.PictureBox3.Size = New System.Drawing.Size(40, 20)
         Me.PictureBox3.TabStop = False
@@ -1320,6 +1321,7 @@ Partial Class Form2
         'PictureBox4
         '
         Me.PictureBox4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.PictureBox4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBox4.Location = New System.Drawing.Point(10, 384)
         Me.PictureBox4.Size = New System.Drawing.Size(40, 20)
         Me.PictureBox4.TabStop = False

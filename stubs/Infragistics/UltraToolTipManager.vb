@@ -5,7 +5,7 @@ Namespace Infragistics.Win.UltraWinToolTip
     Public Class UltraToolTipManager
         Inherits Component
 
-        Private ReadOnly tip As New ToolTip()
+        Private ReadOnly tip As New ToolTip() With {.ShowAlways = True}
 
         Public Sub New()
         End Sub
