@@ -88,7 +88,11 @@ Module Program
     End Sub
 
     Private Function NextByte() As Integer
-        Dim b As Integer = Reader.ReadByte()
+        Dim b As Integer = -1
+        Try
+            b = Reader.ReadByte()
+        Catch ex As IOException
+        End Try
         If b < 0 Then Environment.Exit(0) ' the pty pair went away
         Return b
     End Function
