@@ -16,7 +16,7 @@ Friend Module Ui
         Dim folder = Path.Combine(Path.GetTempPath(), "sytatec-" & Guid.NewGuid().ToString("N"))
         Dim settings = Path.Combine(folder, "C:", "My_setting")
         My.Computer.FileSystem.CopyDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "My_setting"), settings)
-        If log IsNot Nothing Then File.WriteAllText(Path.Combine(settings, "MiteTor", "log.txt"), log)
+        File.WriteAllText(Path.Combine(settings, "MiteTor", "log.txt"), log)
         File.WriteAllText(Path.Combine(settings, "MiteTor", "rev.txt"), rev)
         Environment.CurrentDirectory = folder
         Return settings
@@ -103,7 +103,7 @@ Friend Module Ui
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(args, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>The open window of the given type name that the program did not make, or Nothing.</summary>
+    ''' <summary>The visible window whose type has the given name, such as a file dialog's, or Nothing.</summary>
     Function Dialog(typeName As String) As Form
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = typeName AndAlso f.Visible)
     End Function
