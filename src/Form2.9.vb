@@ -207,7 +207,7 @@ Partial Public Class Form2
     ''' entries and are never added, compared or removed. Items from index 2 on mirror the .txt
     ''' files in file_na.
     ''' </summary>
-    Private Sub ComboBox2_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick
+    Private Sub ComboBox2_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick, ComboBox2.MouseUp
 
         Call subGetFolderAllImageFileName(file_na, saFilePathArray)
 

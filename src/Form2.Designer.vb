@@ -472,7 +472,7 @@ Partial Class Form2
         '
         Me.Main_1_L1.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold)
         Me.Main_1_L1.Location = New System.Drawing.Point(16, 16)
-        Me.Main_1_L1.Size = New System.Drawing.Size(620, 32)
+        Me.Main_1_L1.Size = New System.Drawing.Size(620, 40)
         Me.Main_1_L1.Text = "Main_1_L1"
         Me.Main_1_L1.Name = "Main_1_L1"
         Me.Main_1_L1.TabIndex = 8
@@ -1073,7 +1073,7 @@ Partial Class Form2
         '
         Me.alarm16.AutoSize = True
         Me.alarm16.ForeColor = System.Drawing.Color.Red
-        Me.alarm16.Location = New System.Drawing.Point(590, 25)
+        Me.alarm16.Location = New System.Drawing.Point(490, 52)
         Me.alarm16.Text = "超出範圍"
         Me.alarm16.Visible = False
         Me.alarm16.Name = "alarm16"
@@ -1110,7 +1110,7 @@ Partial Class Form2
         '
         Me.alarm17.AutoSize = True
         Me.alarm17.ForeColor = System.Drawing.Color.Red
-        Me.alarm17.Location = New System.Drawing.Point(590, 81)
+        Me.alarm17.Location = New System.Drawing.Point(490, 108)
         Me.alarm17.Text = "超出範圍"
         Me.alarm17.Visible = False
         Me.alarm17.Name = "alarm17"
@@ -1843,8 +1843,8 @@ Partial Class Form2
         '
         'connectBtn
         '
-        Me.connectBtn.Location = New System.Drawing.Point(680, 30)
-        Me.connectBtn.Size = New System.Drawing.Size(200, 34)
+        Me.connectBtn.Location = New System.Drawing.Point(680, 24)
+        Me.connectBtn.Size = New System.Drawing.Size(200, 40)
         Me.connectBtn.Text = "connectBtn"
         Me.connectBtn.Name = "connectBtn"
         Me.connectBtn.TabIndex = 159
@@ -1911,8 +1911,8 @@ Partial Class Form2
         '
         'Lab_Status
         '
-        Me.Lab_Status.Location = New System.Drawing.Point(716, 312)
-        Me.Lab_Status.Size = New System.Drawing.Size(164, 24)
+        Me.Lab_Status.Location = New System.Drawing.Point(716, 308)
+        Me.Lab_Status.Size = New System.Drawing.Size(164, 32)
         Me.Lab_Status.Text = "Lab_Status"
         Me.Lab_Status.Name = "Lab_Status"
         Me.Lab_Status.TabIndex = 167

@@ -67,26 +67,52 @@ Public Class SettingsTests
         Dim saved = Path.Combine(settings, "mine.txt")
         main.Roll_Cmd.Text = "66"
         Dim listed = Function() main.ComboBox2.Items.Cast(Of String)().ToList()
-        Run(Click(main.Save),
-            Until(Function() Dialog("DialogForm") IsNot Nothing),
-            Act(Sub()
-                    Dim form = Dialog("DialogForm")
-                    form.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = saved
-                    Dim ok = form.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save")
-                    ok.BeginInvoke(New MethodInvoker(AddressOf ok.PerformClick))
-                End Sub),
-            Until(Function() File.Exists(saved)))
+        Run({Click(main.Save)}.Concat(PickFile(saved, "Save")).Concat({Until(Function() File.Exists(saved))}).ToArray())
         Assert.StartsWith("2," & vbTab & vbTab & "2," & vbTab & vbTab & "1,", File.ReadAllText(saved))
         Assert.EndsWith("," & vbTab & vbTab & "50" & vbCrLf, File.ReadAllText(saved))
-        Raise(main.ComboBox2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(main.ComboBox2, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Assert.Equal({"default", "default_2", "mine"}, listed())
         main.Roll_Cmd.Text = "50"
         Run(Act(Sub() main.BeginInvoke(Sub() main.ComboBox2.SelectedItem = "mine")), Answer(True, SYTATEC.My.Resources.En.MSBox_04_t),
             Until(Function() main.Roll_Cmd.Text = "66"))
         Assert.True(main.color_check())
         File.Delete(saved)
-        Raise(main.ComboBox2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(main.ComboBox2, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Assert.Equal({"default", "default_2"}, listed())
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Sub OpenLoadsThePickedFileAndAShortFileChangesNoBox()
+        Dim settings = NewFolder()
+        Dim main = OpenMain()
+        Dim full = Path.Combine(settings, "full.txt")
+        Dim shortFile = Path.Combine(settings, "short.txt")
+        File.WriteAllText(full, String.Join("," & vbTab & vbTab, Enumerable.Range(40, 25)) & vbCrLf)
+        File.WriteAllText(shortFile, "1,2,3" & vbCrLf)
+        Dim open = Function(file As String) {Click(main.Open_setting), Answer(True, SYTATEC.My.Resources.En.MSBox_04_t)}.Concat(PickFile(file, "Open"))
+        Dim loaded = String.Join(",", Enumerable.Range(40, 25))
+        Run(open(full).Concat({Until(Function() Values(main) = loaded)}).ToArray())
+        Assert.True(main.color_check())
+        Run(open(shortFile).Concat({Until(Function() Dialog("MessageBoxForm") IsNot Nothing),
+                                    Act(Sub() Dialog("MessageBoxForm").Close())}).ToArray())
+        Assert.Equal(loaded, Values(main))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Sub UpdateOpensTheUpdatePageAndTheWindowStaysOpen()
+        NewFolder()
+        Dim page = Path.Combine("http:", "www.heli-vendor.example", "updates", "3g_update")
+        Directory.CreateDirectory(page)
+        File.WriteAllText(Path.Combine(page, "3g_update.html"), "#!/bin/sh" & vbLf & "echo run >> opened" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(page, "3g_update.html")).WaitForExit()
+        Dim main = OpenMain()
+        Run(Click(main.net_update), Until(Function() File.Exists("opened")))
+        Threading.Thread.Sleep(500)
+        Application.DoEvents()
+        Assert.Equal("run" & vbLf, File.ReadAllText("opened"))
+        Assert.True(main.Visible)
         CloseAll()
     End Sub
 

@@ -98,6 +98,17 @@ Friend Module Ui
                End Function
     End Function
 
+    ''' <summary>Steps that wait for the file dialog, type the file's path in it and press its button.</summary>
+    Function PickFile(file As String, button As String) As Func(Of Boolean)()
+        Return {Until(Function() Dialog("DialogForm") IsNot Nothing),
+                Act(Sub()
+                        Dim form = Dialog("DialogForm")
+                        form.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                        Dim ok = form.Controls.OfType(Of Button)().First(Function(b) b.Text = button)
+                        ok.BeginInvoke(New MethodInvoker(AddressOf ok.PerformClick))
+                    End Sub)}
+    End Function
+
     ''' <summary>Raises a control's event as the mouse does, through its protected On method.</summary>
     Sub Raise(control As Control, method As String, Optional args As EventArgs = Nothing)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(args, EventArgs.Empty)})
