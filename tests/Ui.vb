@@ -109,6 +109,12 @@ Friend Module Ui
                     End Sub)}
     End Function
 
+    ''' <summary>Places an executable script at the path that adds a line "run" to the record file each time it runs.</summary>
+    Sub PlaceRecorder(path As String, record As String)
+        File.WriteAllText(path, "#!/bin/sh" & vbLf & "echo run >> " & record & vbLf)
+        Process.Start("chmod", "+x """ & path & """").WaitForExit()
+    End Sub
+
     ''' <summary>Raises a control's event as the mouse does, through its protected On method.</summary>
     Sub Raise(control As Control, method As String, Optional args As EventArgs = Nothing)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {If(args, EventArgs.Empty)})
