@@ -12,6 +12,7 @@ mkdir -p "$work/C:"
 cp -r "$root/src/bin/Release/net48/." "$root/stubs/CDM20600.exe" "$work/"
 gcc -shared -fPIC -o "$work/libftd2xx.so" "$root/stubs/ftd2xx/ftd2xx.c" -ldl
 [ -d "$work/C:/My_setting" ] || cp -r "$root/src/My_setting" "$work/C:/My_setting"
+ln -sfn C:/My_setting "$work"/'C:\My_setting'
 page="$work/http:/www.heli-vendor.example/updates/3g_update"
 mkdir -p "$page"
 cp "$root/stubs/update-page.sh" "$page/3g_update.html"
