@@ -31,6 +31,7 @@ Partial Public Class Form2
                     e.Cancel = True
                     SerialPort.Close()
                     connectBtn_Click(sender, e)
+                    Exit Sub
                 End If
 
             End If
@@ -140,7 +141,7 @@ Partial Public Class Form2
                 ' 14, Right keeps 21 - 14 = 7 chars, "abc.txt", giving "abc".
                 SP = InStrRev(saFilePathArray(I), Path.DirectorySeparatorChar)
 
-                SLA1(I) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(I), saFilePathArray(I).Length - SP), ".txt", "")
+                SLA1(I) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(I), saFilePathArray(I).Length - SP), ".txt", "", Compare:=CompareMethod.Text)
 
                 ComboBox2.Items.Add(SLA1(I))
 
@@ -263,8 +264,19 @@ Partial Public Class Form2
 
         Try
             ' Sends "$" every 500 ms until one read returns exactly "G"; a read with "G" among
-            ' other characters does not end the loop.
+            ' other characters does not end the loop. After 6 s the link is closed and both
+            ' buttons are disabled.
+            Dim aaaa As Integer = Environment.TickCount
             Do
+                If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+                    PictureBox6.Image = My.Resources.v3_light_r
+                    PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
+                    Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
+                    rs232close()
+                    Pro_value.Enabled = False
+                    rec_setting.Enabled = False
+                    Exit Sub
+                End If
                 SerialPort.Write("$")
                 TimeDelay(500)
                 sRecv = SerialPort.ReadExisting()

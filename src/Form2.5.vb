@@ -43,7 +43,7 @@ Partial Public Class Form2
                 ' A frame starts with "#DA" (0x23, 0x44, 0x41); only '#' is searched for, then the
                 ' next two bytes must match.
                 If rec_data_buffer(1) <> &H44 Or rec_data_buffer(2) <> &H41 Then
-                    rec_data()
+                    Continue Do
                 End If
 
                 P2_start.Text = Chr(rec_data_buffer(0)) & Chr(rec_data_buffer(1)) & Chr(rec_data_buffer(2))
@@ -87,7 +87,7 @@ Partial Public Class Form2
                 per_check_sum(0) = (per_check_sum(0) And &HFF)
                 If per_check_sum(0) <> rec_data_buffer(35) Then
                     P1_read_re.Text = "" '檢查資料是否一致-change color
-                    rec_data()
+                    Continue Do
                 End If
 
 
@@ -535,9 +535,14 @@ Partial Public Class Form2
         PitchTrimBox.Text = per_check_sum
         ' Check_Sum
 
-        rec_byte = SerialPort.ReadChar
-        ' 'O' (0x4F) confirms the block; on any other reply working stays False and live data does
-        ' not resume.
+        ' Waits up to 6 s for the reply; without one the write counts as failed.
+        SerialPort.ReadTimeout = 6000
+        Try
+            rec_byte = SerialPort.ReadChar
+        Catch ex As Exception
+        End Try
+        ' 'O' (0x4F) confirms the block; on any other reply, or none, working stays False and live
+        ' data does not resume.
         If rec_byte = &H4F Then '傳送不變就代表成功
             P1_send_re.Text = "OK"
         Else
@@ -547,9 +552,20 @@ Partial Public Class Form2
 
         Call FoneBlack()
 
-        ' Set before the second handshake so that rec_data's loop runs once it is called.
+        ' Set before the second handshake so that rec_data's loop runs once it is called. As in the
+        ' first handshake, the link is closed after 6 s without "G".
         working = True
+        aaaa = Environment.TickCount
         Do
+            If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+                PictureBox6.Image = My.Resources.v3_light_r
+                PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
+                Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
+                rs232close()
+                Pro_value.Enabled = False
+                rec_setting.Enabled = False
+                Exit Sub
+            End If
 
             SerialPort.Write("$")
             Call TimeDelay(500)
@@ -565,13 +581,16 @@ Partial Public Class Form2
 
             End If
         Loop Until a2 = "G"
-        ' "#" then "K" requests the live stream; 'G' (0x47) confirms it, and only then does the
-        ' link go back to 38400.
+        ' "#" then "K" requests the live stream; 'G' (0x47) confirms it within 6 s, and only then
+        ' does the link go back to 38400.
         SerialPort.Write("#")
         SerialPort.Write("K")
         Call TimeDelay(10)
         SerialPort.ReadTimeout = 6000
-        rec_byte = SerialPort.ReadChar
+        Try
+            rec_byte = SerialPort.ReadChar
+        Catch ex As Exception
+        End Try
 
         If rec_byte = &H47 Then
 
@@ -666,7 +685,17 @@ Partial Public Class Form2
         Call FoneBlack()
 
         working = True
+        aaaa = Environment.TickCount
         Do
+            If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+                PictureBox6.Image = My.Resources.v3_light_r
+                PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
+                Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
+                rs232close()
+                Pro_value.Enabled = False
+                rec_setting.Enabled = False
+                Exit Sub
+            End If
 
             SerialPort.Write("$")
             Call TimeDelay(500)
@@ -690,7 +719,10 @@ Partial Public Class Form2
 
         Dim rec_byte As Integer
 
-        rec_byte = SerialPort.ReadChar
+        Try
+            rec_byte = SerialPort.ReadChar
+        Catch ex As Exception
+        End Try
 
         If rec_byte = &H47 Then
             Call change_rate_38400()

@@ -366,7 +366,7 @@ Partial Public Class Form2
 
 
         Try
-            Dim num As Short
+            Dim num As Double
             ' Int truncates, so "45.7" is checked as 45. Non-numeric text throws here and is
             ' swallowed, leaving the color and slider as they were.
             num = Int(Roll_Cmd.Text)
@@ -406,7 +406,7 @@ Partial Public Class Form2
 
 
         Try
-            Dim num As Short
+            Dim num As Double
             num = Int(Roll_P.Text)
             If (num < 30 Or num > 100) Then
                 Me.ErrorProvider1.SetError(Roll_P, "Over Range.")
@@ -436,7 +436,7 @@ Partial Public Class Form2
 
 
         Try
-            Dim num As Short
+            Dim num As Double
             num = Int(Roll_I.Text)
             If (num < 30 Or num > 100) Then
                 Me.ErrorProvider1.SetError(Roll_I, "Over Range.")
@@ -466,7 +466,7 @@ Partial Public Class Form2
 
 
         Try
-            Dim num As Short
+            Dim num As Double
             num = Int(Roll_D.Text)
             If (num < 0 Or num > 100) Then
                 Me.ErrorProvider1.SetError(Roll_D, "Over Range.")

@@ -30,11 +30,10 @@ Partial Public Class Form2
         ' This block runs after the numeric branch on purpose: the error was just cleared, and a
         ' range failure sets it again. In the other order, the clear would erase "Over Range.".
         Try
-            Dim aa01 As Int16
-            ' Int truncates toward negative infinity before the Int16 assignment. For example,
-            ' "4.9" becomes 4 and "-0.5" becomes -1. Text that is not numeric, or is outside
-            ' -32768 to 32767, throws here. The empty catch then skips the range check and the
-            ' slider update.
+            Dim aa01 As Double
+            ' Int truncates toward negative infinity. For example, "4.9" becomes 4 and "-0.5"
+            ' becomes -1. Text that is not numeric throws here. The empty catch then skips the
+            ' range check and the slider update.
             aa01 = Int(Roll_EXP_Level.Text)
             ' With Int truncation, the 0 to 5 range accepts "5.9" (read as 5) but rejects "-0.5"
             ' (read as -1).
@@ -66,7 +65,7 @@ Partial Public Class Form2
             alarm06.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Ele_Cmd.Text)
             If aa01 < 30 Or aa01 > 100 Then
                 ErrorProvider1.SetError(Ele_Cmd, "Over Range.")
@@ -94,7 +93,7 @@ Partial Public Class Form2
             alarm07.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(ElevatorPTextBox.Text)
             If aa01 < 30 Or aa01 > 100 Then
                 ErrorProvider1.SetError(ElevatorPTextBox, "Over Range.")
@@ -122,7 +121,7 @@ Partial Public Class Form2
             alarm08.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(ElevatorITextBox.Text)
             If aa01 < 30 Or aa01 > 100 Then
                 ErrorProvider1.SetError(ElevatorITextBox, "Over Range.")
@@ -150,7 +149,7 @@ Partial Public Class Form2
             alarm09.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(ElevatorDTextBox.Text)
             ' The D gains accept 0 to 100 inclusive, so 0 is a valid entry.
             If aa01 < 0 Or aa01 > 100 Then
@@ -179,7 +178,7 @@ Partial Public Class Form2
             alarm10.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Setting02TextBox.Text)
             ' Setting02TextBox shares the 0 to 5 range with Roll_EXP_Level. Its slider is slide32.
             If aa01 < 0 Or aa01 > 5 Then
@@ -208,7 +207,7 @@ Partial Public Class Form2
             alarm11.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Yaw_Cmd.Text)
             If aa01 < 30 Or aa01 > 100 Then
                 ErrorProvider1.SetError(Yaw_Cmd, "Over Range.")
@@ -236,7 +235,7 @@ Partial Public Class Form2
             alarm12.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Yaw_P.Text)
             If aa01 < 30 Or aa01 > 100 Then
                 ErrorProvider1.SetError(Yaw_P, "Over Range.")
@@ -264,7 +263,7 @@ Partial Public Class Form2
             alarm13.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Yaw_I.Text)
             If aa01 < 30 Or aa01 > 100 Then
                 ErrorProvider1.SetError(Yaw_I, "Over Range.")
@@ -292,7 +291,7 @@ Partial Public Class Form2
             alarm14.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Yaw_D.Text)
             If aa01 < 0 Or aa01 > 100 Then
                 ErrorProvider1.SetError(Yaw_D, "Over Range.")
@@ -320,7 +319,7 @@ Partial Public Class Form2
             alarm15.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Yaw_Comp.Text)
             ' Yaw_Comp accepts 0 to 100 inclusive, the same range as the D gains.
             If aa01 < 0 Or aa01 > 100 Then
@@ -349,7 +348,7 @@ Partial Public Class Form2
             alarm16.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Hiller.Text)
             ' Hiller and Bell each accept 30 to 80. Their sum is also bounded further down.
             If aa01 < 30 Or aa01 > 80 Then
@@ -390,6 +389,10 @@ Partial Public Class Form2
                 alarm16.Text = "100<She+Bell<150"
 
                 alarm16.Visible = True
+            ElseIf ErrorProvider1.GetError(Bell) = "100< She+Bell <150" Then
+                ' A sum put right here also clears the pair error that Bell's handler left.
+                ErrorProvider1.SetError(Bell, "")
+                alarm17.Visible = False
             End If
         End If
 
@@ -431,7 +434,7 @@ Partial Public Class Form2
         End If
         ' Bell's checks mirror Hiller's, but failures are reported on Bell and alarm17.
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Bell.Text)
             If aa01 < 30 Or aa01 > 80 Then
                 ErrorProvider1.SetError(Bell, "Over Range.")
@@ -467,6 +470,9 @@ Partial Public Class Form2
                 ErrorProvider1.SetError(Bell, "100< She+Bell <150")
                 alarm17.Text = "100<She+Bell<150"
                 alarm17.Visible = True
+            ElseIf ErrorProvider1.GetError(Hiller) = "100< She+Bell <150" Then
+                ErrorProvider1.SetError(Hiller, "")
+                alarm16.Visible = False
             End If
         End If
 
@@ -504,7 +510,7 @@ Partial Public Class Form2
             alarm18.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(P1_t24.Text)
             ' P1_t24 accepts 0 to 100 inclusive, and slide27 is its paired slider.
             If aa01 < 0 Or aa01 > 100 Then
@@ -533,7 +539,7 @@ Partial Public Class Form2
             alarm19.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Back.Text)
 
             ' Back accepts 10 to 100 inclusive.
@@ -563,7 +569,7 @@ Partial Public Class Form2
             alarm20.Visible = False
         End If
         Try
-            Dim aa01 As Int16
+            Dim aa01 As Double
             aa01 = Int(Roll_Ele_Comp.Text)
             ' Roll_Ele_Comp accepts 20 to 100 inclusive.
             If aa01 < 20 Or aa01 > 100 Then

@@ -17,9 +17,8 @@ Partial Public Class Form2
         End If
         Try
             ' Int floors before the range test. "100.9" passes as 100, "19.9" fails as 19, and
-            ' "-0.5" becomes -1. Numeric text beyond the Int16 range, such as "40000", throws in
-            ' CShort, and the catch ends the handler before the range test and the slider update.
-            Dim p25 As Int16 = CShort(Int(Piro_Opt.Text))
+            ' "-0.5" becomes -1.
+            Dim p25 As Double = Int(Piro_Opt.Text)
             ' Valid range is 20 to 100 inclusive. This test runs after the numeric check has
             ' cleared the error and enabled Pro_value, so it must stay second to override them.
             If p25 < 20 Or p25 > 100 Then
@@ -55,9 +54,7 @@ Partial Public Class Form2
             alarm22.Visible = False
         End If
         Try
-            ' Numeric text beyond the Int16 range throws here, and the catch skips the range test
-            ' and the slider update.
-            Dim p18 As Int16 = CShort(Int(Bell_Delay.Text))
+            Dim p18 As Double = Int(Bell_Delay.Text)
             ' Same checks as Piro_Opt, but the range is 20 to 95 inclusive. Int floors, so "95.5"
             ' passes as 95 and "19.9" fails as 19.
             If p18 < 20 Or p18 > 95 Then

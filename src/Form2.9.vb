@@ -222,7 +222,7 @@ Partial Public Class Form2
                 ' "C:\My_setting\hover.txt" has length 23 and its last "\" at 14, so Right(…, 9)
                 ' gives "hover.txt" and the Replace leaves "hover".
                 k = InStrRev(saFilePathArray(m), Path.DirectorySeparatorChar)
-                sfname(m) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(m), saFilePathArray(m).Length - k), ".txt", "")
+                sfname(m) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(m), saFilePathArray(m).Length - k), ".txt", "", Compare:=CompareMethod.Text)
                 Flg_chk_click_file = False
 
                 ' Starts at 2 to skip the fixed entries. The name is added only if no listed entry
@@ -252,7 +252,7 @@ Partial Public Class Form2
             m = 0
             For m = 0 To sfname.GetUpperBound(0)
                 k = InStrRev(saFilePathArray(m), Path.DirectorySeparatorChar)
-                sfname(m) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(m), saFilePathArray(m).Length - k), ".txt", "")
+                sfname(m) = Replace(Microsoft.VisualBasic.Right(saFilePathArray(m), saFilePathArray(m).Length - k), ".txt", "", Compare:=CompareMethod.Text)
             Next
             ' Holds the indexes of entries to remove, slots 0 to 100.
             Dim sr(100) As UInt16

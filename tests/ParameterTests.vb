@@ -51,7 +51,8 @@ Public Class ParameterTests
                 Assert.Equal("", main.ErrorProvider1.GetError(box))
                 Assert.False(alarm.Visible, box.Name)
             Next
-            For Each bad In {row.Item3 - 1, row.Item4 + 1}
+            ' 40000 is past what a 16-bit number holds.
+            For Each bad In {row.Item3 - 1, row.Item4 + 1, 40000}
                 box.Text = bad.ToString()
                 Assert.Equal("Over Range.", main.ErrorProvider1.GetError(box))
                 Assert.True(alarm.Visible, box.Name)

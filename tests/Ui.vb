@@ -136,22 +136,52 @@ Friend Module Ui
 
 End Module
 
-''' <summary>The unit's stand-in, on a pseudo-terminal that the current folder links as COM7.</summary>
+''' <summary>
+''' The unit on a pseudo-terminal that the current folder links as COM7: its stand-in, or a script
+''' played from here of what the program sends and the answer, pair by pair, after which it is silent.
+''' </summary>
 Friend Class UnitLink
     Implements IDisposable
 
     Private ReadOnly socat As Process
     Private ReadOnly unit As Process
 
-    Sub New()
+    Sub New(Optional script As String() = Nothing)
         socat = Start("socat", "pty,raw,echo=0,link=COM7 pty,raw,echo=0,link=unit-port")
         Dim clock = Stopwatch.StartNew()
         Do Until File.Exists("unit-port") AndAlso File.Exists("COM7")
             If clock.Elapsed.TotalSeconds > 10 Then Throw New TimeoutException("socat made no ports")
             Thread.Sleep(20)
         Loop
+        If script IsNot Nothing Then
+            Play(script)
+            Return
+        End If
         unit = Start("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "unit.exe") & """ unit-port")
         unit.StandardOutput.ReadLine()
+    End Sub
+
+    Private Shared Sub Play(script As String())
+        Dim reader As New FileStream("unit-port", FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+        Dim writer As New FileStream("unit-port", FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+        Dim player As New Thread(
+            Sub()
+                Try
+                    For i = 0 To script.Length - 1 Step 2
+                        Dim heard = ""
+                        Do Until heard.EndsWith(script(i), StringComparison.Ordinal)
+                            Dim b = reader.ReadByte()
+                            If b < 0 Then Return
+                            heard &= ChrW(b)
+                        Loop
+                        Dim answer = script(i + 1).Select(Function(c) CByte(AscW(c))).ToArray()
+                        writer.Write(answer, 0, answer.Length)
+                        writer.Flush()
+                    Next
+                Catch ex As IOException
+                End Try
+            End Sub) With {.IsBackground = True}
+        player.Start()
     End Sub
 
     Private Shared Function Start(program As String, arguments As String) As Process
