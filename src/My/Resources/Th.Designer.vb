@@ -5,7 +5,7 @@ Namespace My.Resources
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-    Friend Class UiStrings
+    Friend Class Th
 
         Private Shared resourceMan As Global.System.Resources.ResourceManager
 
@@ -22,7 +22,7 @@ Namespace My.Resources
         Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("SYTATEC.Th", GetType(UiStrings).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("SYTATEC.Th", GetType(Th).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan

@@ -8,7 +8,7 @@ Namespace My.Resources
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0"),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Class LocalizedStrings
+    Friend Class Pl
         
         Private Shared resourceMan As Global.System.Resources.ResourceManager
         
@@ -25,7 +25,7 @@ Namespace My.Resources
         Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("SYTATEC.Pl", GetType(LocalizedStrings).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("SYTATEC.Pl", GetType(Pl).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
