@@ -116,7 +116,7 @@ Partial Public Class Form2
         Me.Tip_Yaw_I = My.Resources.En.Tip_Yaw_I
         Me.Tip_Yaw_D = My.Resources.En.Tip_Yaw_D
         Me.Tip_Yaw_Comp = My.Resources.En.Tip_Yaw_Comp
-        Me.RudderAccTip2 = My.Resources.En.Tip_Rud_Acc_2
+        Me.Tip_Rud_Acc_2 = My.Resources.En.Tip_Rud_Acc_2
         Me.Tip_Hiller = My.Resources.En.Tip_Hiller
         Me.Tip_Bell = My.Resources.En.Tip_Bell
         ' In Culture_En, Tip_Pitch_Compensate sits among the later tips. Its place among the
@@ -127,8 +127,8 @@ Partial Public Class Form2
         Me.Tip_Roll_Ele_Comp = My.Resources.En.Tip_Roll_Ele_Comp
         Me.Tip_Piro_Opt = My.Resources.En.Tip_Piro_Opt
         Me.Tip_Bell_Delay = My.Resources.En.Tip_Bell_Delay
-        Me.PbTip3 = My.Resources.En.Tip_PB_3
-        Me.PbTip4 = My.Resources.En.Tip_PB_4
+        Me.Tip_PB_3 = My.Resources.En.Tip_PB_3
+        Me.Tip_PB_4 = My.Resources.En.Tip_PB_4
         Me.Tip_connect = My.Resources.En.Tip_connect
         Me.Tip_pro = My.Resources.En.Tip_pro
         Me.Tip_Read = My.Resources.En.Tip_Read
@@ -161,7 +161,7 @@ Partial Public Class Form2
         Me.Tip_Digital = My.Resources.En.Tip_Digital
 
         Me.Tip_Yaw_Rev = My.Resources.En.Tip_Yaw_Rev
-        Me.E250Tip = My.Resources.En.Tip_E250
+        Me.Tip_E250 = My.Resources.En.Tip_E250
     End Sub
 
     ''' <summary>
@@ -281,7 +281,7 @@ Partial Public Class Form2
         Me.Tip_Yaw_I = My.Resources.Ge.Tip_Yaw_I
         Me.Tip_Yaw_D = My.Resources.Ge.Tip_Yaw_D
         Me.Tip_Yaw_Comp = My.Resources.Ge.Tip_Yaw_Comp
-        Me.RudderAccTip2 = My.Resources.Ge.Tip_Rud_Acc_2
+        Me.Tip_Rud_Acc_2 = My.Resources.Ge.Tip_Rud_Acc_2
         Me.Tip_Hiller = My.Resources.Ge.Tip_Hiller
         Me.Tip_Bell = My.Resources.Ge.Tip_Bell
         Me.Tip_Pitch_Compensate = My.Resources.Ge.Tip_Pitch_Compensate
@@ -289,8 +289,8 @@ Partial Public Class Form2
         Me.Tip_Roll_Ele_Comp = My.Resources.Ge.Tip_Roll_Ele_Comp
         Me.Tip_Piro_Opt = My.Resources.Ge.Tip_Piro_Opt
         Me.Tip_Bell_Delay = My.Resources.Ge.Tip_Bell_Delay
-        Me.PbTip3 = My.Resources.Ge.Tip_PB_3
-        Me.PbTip4 = My.Resources.Ge.Tip_PB_4
+        Me.Tip_PB_3 = My.Resources.Ge.Tip_PB_3
+        Me.Tip_PB_4 = My.Resources.Ge.Tip_PB_4
         Me.Tip_connect = My.Resources.Ge.Tip_connect
         Me.Tip_pro = My.Resources.Ge.Tip_pro
         Me.Tip_Read = My.Resources.Ge.Tip_Read
@@ -320,7 +320,7 @@ Partial Public Class Form2
         Me.Tip_Half_PWM = My.Resources.Ge.Tip_Half_PWM
         Me.Tip_Digital = My.Resources.Ge.Tip_Digital
         Me.Tip_Yaw_Rev = My.Resources.Ge.Tip_Yaw_Rev
-        Me.E250Tip = My.Resources.Ge.Tip_E250
+        Me.Tip_E250 = My.Resources.Ge.Tip_E250
     End Sub
 
 

@@ -117,8 +117,7 @@ Partial Public Class Form2
         MSBox_05_tile = My.Resources.Cn.MSBox_05_t
         MSBox_05_con = My.Resources.Cn.MSBox_05_con
 
-        ' Field names do not always match the keys. RudderAccTip2, PbTip3, PbTip4 and E250Tip take
-        ' Tip_Rud_Acc_2, Tip_PB_3, Tip_PB_4 and Tip_E250. Tip_net_update takes Tip_update.
+        ' Tip_net_update takes the key Tip_update.
         Tip_Roll_Cmd = My.Resources.Cn.Tip_Roll_Cmd
         Tip_Roll_P = My.Resources.Cn.Tip_Roll_P
         Tip_Roll_I = My.Resources.Cn.Tip_Roll_I
@@ -135,7 +134,7 @@ Partial Public Class Form2
         Tip_Yaw_I = My.Resources.Cn.Tip_Yaw_I
         Tip_Yaw_D = My.Resources.Cn.Tip_Yaw_D
         Tip_Yaw_Comp = My.Resources.Cn.Tip_Yaw_Comp
-        RudderAccTip2 = My.Resources.Cn.Tip_Rud_Acc_2
+        Tip_Rud_Acc_2 = My.Resources.Cn.Tip_Rud_Acc_2
         Tip_Hiller = My.Resources.Cn.Tip_Hiller
         Tip_Bell = My.Resources.Cn.Tip_Bell
         Tip_Pitch_Compensate = My.Resources.Cn.Tip_Pitch_Compensate
@@ -143,8 +142,8 @@ Partial Public Class Form2
         Tip_Roll_Ele_Comp = My.Resources.Cn.Tip_Roll_Ele_Comp
         Tip_Piro_Opt = My.Resources.Cn.Tip_Piro_Opt
         Tip_Bell_Delay = My.Resources.Cn.Tip_Bell_Delay
-        PbTip3 = My.Resources.Cn.Tip_PB_3
-        PbTip4 = My.Resources.Cn.Tip_PB_4
+        Tip_PB_3 = My.Resources.Cn.Tip_PB_3
+        Tip_PB_4 = My.Resources.Cn.Tip_PB_4
 
         Tip_connect = My.Resources.Cn.Tip_connect
         Tip_pro = My.Resources.Cn.Tip_pro
@@ -176,7 +175,7 @@ Partial Public Class Form2
         Tip_Half_PWM = My.Resources.Cn.Tip_Half_PWM
         Tip_Digital = My.Resources.Cn.Tip_Digital
         Tip_Yaw_Rev = My.Resources.Cn.Tip_Yaw_Rev
-        E250Tip = My.Resources.Cn.Tip_E250
+        Tip_E250 = My.Resources.Cn.Tip_E250
 
     End Sub
 
@@ -297,7 +296,7 @@ Partial Public Class Form2
         Tip_Yaw_D = My.Resources.Ja.Tip_Yaw_D
         Tip_Yaw_Comp = My.Resources.Ja.Tip_Yaw_Comp
         ' The same field-to-key renames as in Culture_Cn apply here and further down.
-        RudderAccTip2 = My.Resources.Ja.Tip_Rud_Acc_2
+        Tip_Rud_Acc_2 = My.Resources.Ja.Tip_Rud_Acc_2
 
         Tip_Hiller = My.Resources.Ja.Tip_Hiller
         Tip_Bell = My.Resources.Ja.Tip_Bell
@@ -306,8 +305,8 @@ Partial Public Class Form2
         Tip_Roll_Ele_Comp = My.Resources.Ja.Tip_Roll_Ele_Comp
         Tip_Piro_Opt = My.Resources.Ja.Tip_Piro_Opt
         Tip_Bell_Delay = My.Resources.Ja.Tip_Bell_Delay
-        PbTip3 = My.Resources.Ja.Tip_PB_3
-        PbTip4 = My.Resources.Ja.Tip_PB_4
+        Tip_PB_3 = My.Resources.Ja.Tip_PB_3
+        Tip_PB_4 = My.Resources.Ja.Tip_PB_4
 
         Tip_connect = My.Resources.Ja.Tip_connect
         Tip_pro = My.Resources.Ja.Tip_pro
@@ -338,7 +337,7 @@ Partial Public Class Form2
         Tip_Half_PWM = My.Resources.Ja.Tip_Half_PWM
         Tip_Digital = My.Resources.Ja.Tip_Digital
         Tip_Yaw_Rev = My.Resources.Ja.Tip_Yaw_Rev
-        E250Tip = My.Resources.Ja.Tip_E250
+        Tip_E250 = My.Resources.Ja.Tip_E250
     End Sub
 
 

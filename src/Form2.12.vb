@@ -153,9 +153,7 @@ Partial Public Class Form2
         Tip_Yaw_I = My.Resources.Fr.Tip_Yaw_I
         Tip_Yaw_D = My.Resources.Fr.Tip_Yaw_D
         Tip_Yaw_Comp = My.Resources.Fr.Tip_Yaw_Comp
-        ' These field names differ from their resource keys (RudderAccTip2 ← Tip_Rud_Acc_2,
-        ' PbTip3/4 ← Tip_PB_3/4, E250Tip ← Tip_E250), so match them by key when adding a language.
-        RudderAccTip2 = My.Resources.Fr.Tip_Rud_Acc_2
+        Tip_Rud_Acc_2 = My.Resources.Fr.Tip_Rud_Acc_2
         Tip_Hiller = My.Resources.Fr.Tip_Hiller
 
         Tip_Bell = My.Resources.Fr.Tip_Bell
@@ -165,8 +163,8 @@ Partial Public Class Form2
         Tip_Piro_Opt = My.Resources.Fr.Tip_Piro_Opt
         Tip_Bell_Delay = My.Resources.Fr.Tip_Bell_Delay
 
-        PbTip3 = My.Resources.Fr.Tip_PB_3
-        PbTip4 = My.Resources.Fr.Tip_PB_4
+        Tip_PB_3 = My.Resources.Fr.Tip_PB_3
+        Tip_PB_4 = My.Resources.Fr.Tip_PB_4
 
         Tip_connect = My.Resources.Fr.Tip_connect
         Tip_pro = My.Resources.Fr.Tip_pro
@@ -197,7 +195,7 @@ Partial Public Class Form2
         Tip_Half_PWM = My.Resources.Fr.Tip_Half_PWM
         Tip_Digital = My.Resources.Fr.Tip_Digital
         Tip_Yaw_Rev = My.Resources.Fr.Tip_Yaw_Rev
-        E250Tip = My.Resources.Fr.Tip_E250
+        Tip_E250 = My.Resources.Fr.Tip_E250
 
     End Sub
 
@@ -350,7 +348,7 @@ Partial Public Class Form2
         Tip_Yaw_I = My.Resources.Pl.Tip_Yaw_I
         Tip_Yaw_D = My.Resources.Pl.Tip_Yaw_D
         Tip_Yaw_Comp = My.Resources.Pl.Tip_Yaw_Comp
-        RudderAccTip2 = My.Resources.Pl.Tip_Rud_Acc_2
+        Tip_Rud_Acc_2 = My.Resources.Pl.Tip_Rud_Acc_2
         Tip_Hiller = My.Resources.Pl.Tip_Hiller
 
         Tip_Bell = My.Resources.Pl.Tip_Bell
@@ -360,8 +358,8 @@ Partial Public Class Form2
         Tip_Piro_Opt = My.Resources.Pl.Tip_Piro_Opt
         Tip_Bell_Delay = My.Resources.Pl.Tip_Bell_Delay
 
-        PbTip3 = My.Resources.Pl.Tip_PB_3
-        PbTip4 = My.Resources.Pl.Tip_PB_4
+        Tip_PB_3 = My.Resources.Pl.Tip_PB_3
+        Tip_PB_4 = My.Resources.Pl.Tip_PB_4
 
         Tip_connect = My.Resources.Pl.Tip_connect
         Tip_pro = My.Resources.Pl.Tip_pro
@@ -390,7 +388,7 @@ Partial Public Class Form2
         Tip_Half_PWM = My.Resources.Pl.Tip_Half_PWM
         Tip_Digital = My.Resources.Pl.Tip_Digital
         Tip_Yaw_Rev = My.Resources.Pl.Tip_Yaw_Rev
-        E250Tip = My.Resources.Pl.Tip_E250
+        Tip_E250 = My.Resources.Pl.Tip_E250
 
 
     End Sub

@@ -136,10 +136,7 @@ Partial Public Class Form2
         Me.Tip_Yaw_I = My.Resources.Ko.Tip_Yaw_I
         Me.Tip_Yaw_D = My.Resources.Ko.Tip_Yaw_D
         Me.Tip_Yaw_Comp = My.Resources.Ko.Tip_Yaw_Comp
-        ' Member names here do not follow the key names: RudderAccTip2 reads Tip_Rud_Acc_2, PbTip3
-        ' and PbTip4 read Tip_PB_3 and Tip_PB_4, and E250Tip reads Tip_E250. Renaming a key means
-        ' changing these lines in both methods.
-        Me.RudderAccTip2 = My.Resources.Ko.Tip_Rud_Acc_2
+        Me.Tip_Rud_Acc_2 = My.Resources.Ko.Tip_Rud_Acc_2
         Me.Tip_Hiller = My.Resources.Ko.Tip_Hiller
         Me.Tip_Bell = My.Resources.Ko.Tip_Bell
         Me.Tip_Pitch_Compensate = My.Resources.Ko.Tip_Pitch_Compensate
@@ -147,8 +144,8 @@ Partial Public Class Form2
         Me.Tip_Roll_Ele_Comp = My.Resources.Ko.Tip_Roll_Ele_Comp
         Me.Tip_Piro_Opt = My.Resources.Ko.Tip_Piro_Opt
         Me.Tip_Bell_Delay = My.Resources.Ko.Tip_Bell_Delay
-        Me.PbTip3 = My.Resources.Ko.Tip_PB_3
-        Me.PbTip4 = My.Resources.Ko.Tip_PB_4
+        Me.Tip_PB_3 = My.Resources.Ko.Tip_PB_3
+        Me.Tip_PB_4 = My.Resources.Ko.Tip_PB_4
 
         Me.Tip_connect = My.Resources.Ko.Tip_connect
         Me.Tip_pro = My.Resources.Ko.Tip_pro
@@ -178,7 +175,7 @@ Partial Public Class Form2
         Me.Tip_Half_PWM = My.Resources.Ko.Tip_Half_PWM
         Me.Tip_Digital = My.Resources.Ko.Tip_Digital
         Me.Tip_Yaw_Rev = My.Resources.Ko.Tip_Yaw_Rev
-        Me.E250Tip = My.Resources.Ko.Tip_E250
+        Me.Tip_E250 = My.Resources.Ko.Tip_E250
 
 
     End Sub
@@ -311,9 +308,7 @@ Partial Public Class Form2
         Me.Tip_Yaw_I = My.Resources.Th.Tip_Yaw_I
         Me.Tip_Yaw_D = My.Resources.Th.Tip_Yaw_D
         Me.Tip_Yaw_Comp = My.Resources.Th.Tip_Yaw_Comp
-        ' These three members read keys with different names (Tip_Rud_Acc_2, Tip_PB_3, Tip_PB_4).
-        ' They must match the keys used in Culture_Ko.
-        Me.RudderAccTip2 = My.Resources.Th.Tip_Rud_Acc_2
+        Me.Tip_Rud_Acc_2 = My.Resources.Th.Tip_Rud_Acc_2
         Me.Tip_Hiller = My.Resources.Th.Tip_Hiller
         Me.Tip_Bell = My.Resources.Th.Tip_Bell
         Me.Tip_Pitch_Compensate = My.Resources.Th.Tip_Pitch_Compensate
@@ -321,8 +316,8 @@ Partial Public Class Form2
         Me.Tip_Roll_Ele_Comp = My.Resources.Th.Tip_Roll_Ele_Comp
         Me.Tip_Piro_Opt = My.Resources.Th.Tip_Piro_Opt
         Me.Tip_Bell_Delay = My.Resources.Th.Tip_Bell_Delay
-        Me.PbTip3 = My.Resources.Th.Tip_PB_3
-        Me.PbTip4 = My.Resources.Th.Tip_PB_4
+        Me.Tip_PB_3 = My.Resources.Th.Tip_PB_3
+        Me.Tip_PB_4 = My.Resources.Th.Tip_PB_4
 
         Me.Tip_connect = My.Resources.Th.Tip_connect
         Me.Tip_pro = My.Resources.Th.Tip_pro
@@ -353,6 +348,6 @@ Partial Public Class Form2
         Me.Tip_Digital = My.Resources.Th.Tip_Digital
         Me.Tip_Yaw_Rev = My.Resources.Th.Tip_Yaw_Rev
         ' Reads key Tip_E250. This is the last member that both methods assign.
-        Me.E250Tip = My.Resources.Th.Tip_E250
+        Me.Tip_E250 = My.Resources.Th.Tip_E250
     End Sub
 End Class

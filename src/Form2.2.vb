@@ -28,8 +28,8 @@ Partial Public Class Form2
 
     Dim link_chk_flg As Boolean = False
 
-    Dim _flagOne As Boolean = True
-    Dim _flagTwo As Boolean = True
+    Dim P3box_flg As Boolean = True
+    Dim P4box_flg As Boolean = True
 
     Public Sub New()
         InitializeComponent()

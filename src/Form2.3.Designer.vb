@@ -1,8 +1,8 @@
 Partial Class Form2
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents PitchTrimBox As System.Windows.Forms.TextBox
-    Friend WithEvents ThrottleTrimBox As System.Windows.Forms.TextBox
+    Friend WithEvents Check_Sum As System.Windows.Forms.TextBox
+    Friend WithEvents P1_t04 As System.Windows.Forms.TextBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
@@ -28,11 +28,11 @@ Partial Class Form2
     Friend WithEvents Main_12_5 As System.Windows.Forms.Label
     Friend WithEvents CCPM_Normal As System.Windows.Forms.TextBox
     Friend WithEvents Half_PWM As System.Windows.Forms.TextBox
-    Friend WithEvents E250TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E250 As System.Windows.Forms.TextBox
     Friend WithEvents Digital As System.Windows.Forms.TextBox
-    Friend WithEvents YawReverseBox As System.Windows.Forms.TextBox
+    Friend WithEvents Yaw_Rev As System.Windows.Forms.TextBox
     Friend WithEvents Version As System.Windows.Forms.TextBox
-    Friend WithEvents ElevatorReverseBox As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_Rev As System.Windows.Forms.TextBox
     Friend WithEvents Roll_Rev As System.Windows.Forms.TextBox
     Friend WithEvents slide_Roll_EXP_Level As Infragistics.Win.UltraWinEditors.UltraTrackBar
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
@@ -40,14 +40,14 @@ Partial Class Form2
     Friend WithEvents move3 As System.Windows.Forms.TextBox
     Friend WithEvents move4 As System.Windows.Forms.TextBox
     Friend WithEvents move2 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox7 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents ChannelBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Yaw_Gain As System.Windows.Forms.TextBox
+    Friend WithEvents Yaw_Rlimit As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_Gain As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_Gain As System.Windows.Forms.TextBox
+    Friend WithEvents Yaw_Dly As System.Windows.Forms.TextBox
+    Friend WithEvents Yaw_LLimit As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_Limit As System.Windows.Forms.TextBox
+    Friend WithEvents Ail_Limit As System.Windows.Forms.TextBox
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents alarm01 As System.Windows.Forms.Label
     Friend WithEvents alarm05 As System.Windows.Forms.Label

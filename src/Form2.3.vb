@@ -26,8 +26,8 @@ Partial Public Class Form2
         UltraToolTipManager1.GetUltraToolTip(slide_Roll_Ele_Comp).ToolTipText = Tip_Roll_Ele_Comp
         UltraToolTipManager1.GetUltraToolTip(slide_Piro_Opt).ToolTipText = Tip_Piro_Opt
         UltraToolTipManager1.GetUltraToolTip(slide_Bell_Delay).ToolTipText = Tip_Bell_Delay
-        UltraToolTipManager1.GetUltraToolTip(PictureBox3).ToolTipText = PbTip3
-        UltraToolTipManager1.GetUltraToolTip(PictureBox4).ToolTipText = PbTip4
+        UltraToolTipManager1.GetUltraToolTip(PictureBox3).ToolTipText = Tip_PB_3
+        UltraToolTipManager1.GetUltraToolTip(PictureBox4).ToolTipText = Tip_PB_4
         UltraToolTipManager1.GetUltraToolTip(slide_Roll_Rate).ToolTipText = Tip_Roll_Rate
         UltraToolTipManager1.GetUltraToolTip(slide_Ele_Rate).ToolTipText = Tip_Ele_Rate
         UltraToolTipManager1.GetUltraToolTip(slide_Pit_Rate).ToolTipText = Tip_Pit_Rate
@@ -41,9 +41,9 @@ Partial Public Class Form2
         UltraToolTipManager1.GetUltraToolTip(slide_Yaw_Rlimit).ToolTipText = Tip_Yaw_RLimit
         UltraToolTipManager1.GetUltraToolTip(slide_Yaw_Gain).ToolTipText = Tip_Yaw_Gain
         UltraToolTipManager1.GetUltraToolTip(Roll_Rev).ToolTipText = Tip_Roll_Rev
-        UltraToolTipManager1.GetUltraToolTip(ElevatorReverseBox).ToolTipText = Tip_Ele_Rev
-        UltraToolTipManager1.GetUltraToolTip(YawReverseBox).ToolTipText = Tip_Yaw_Rev
-        UltraToolTipManager1.GetUltraToolTip(E250TextBox).ToolTipText = E250Tip
+        UltraToolTipManager1.GetUltraToolTip(Ele_Rev).ToolTipText = Tip_Ele_Rev
+        UltraToolTipManager1.GetUltraToolTip(Yaw_Rev).ToolTipText = Tip_Yaw_Rev
+        UltraToolTipManager1.GetUltraToolTip(E250).ToolTipText = Tip_E250
         UltraToolTipManager1.GetUltraToolTip(Digital).ToolTipText = Tip_Digital
         UltraToolTipManager1.GetUltraToolTip(Half_PWM).ToolTipText = Tip_Half_PWM
         UltraToolTipManager1.GetUltraToolTip(CCPM_Normal).ToolTipText = Tip_CCPM_Normal

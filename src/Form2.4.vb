@@ -46,8 +46,8 @@ Partial Public Class Form2
         Dim SE As String
         Label9.Visible = False
         Label33.Visible = False
-        ThrottleTrimBox.Visible = False
-        PitchTrimBox.Visible = False
+        P1_t04.Visible = False
+        Check_Sum.Visible = False
         Label26.Visible = False
         Label53.Visible = False
         P2_20.Visible = False

@@ -102,24 +102,24 @@ Partial Public Class Form2
 
 
                 If rec_data_buffer(&H4) = 1 Then
-                    ElevatorReverseBox.Text = Main_12_1_str_1
+                    Ele_Rev.Text = Main_12_1_str_1
                 End If
                 If rec_data_buffer(&H4) = 0 Then
-                    ElevatorReverseBox.Text = Main_12_1_str_0
+                    Ele_Rev.Text = Main_12_1_str_0
                 End If
 
                 If rec_data_buffer(&H5) = 1 Then
-                    YawReverseBox.Text = Main_12_1_str_1
+                    Yaw_Rev.Text = Main_12_1_str_1
                 End If
                 If rec_data_buffer(&H5) = 0 Then
-                    YawReverseBox.Text = Main_12_1_str_0
+                    Yaw_Rev.Text = Main_12_1_str_0
                 End If
 
                 If rec_data_buffer(&H6) = 1 Then
-                    E250TextBox.Text = Main_12_2_str_0
+                    E250.Text = Main_12_2_str_0
                 End If
                 If rec_data_buffer(&H6) = 0 Then
-                    E250TextBox.Text = Main_12_2_str_1
+                    E250.Text = Main_12_2_str_1
                 End If
 
                 If rec_data_buffer(&H7) = 1 Then
@@ -209,22 +209,22 @@ Partial Public Class Form2
                         Case 5   'x1
                             If yy >= 1200 / 10 Then yy = 1200 / 10
                             If yy <= 0 Then yy = 0
-                            ChannelBox4.Text = yy    'X1
+                            Yaw_Dly.Text = yy    'X1
                             slide_Yaw_Dly.Value = yy
                         Case 6 'x2
                             If yy >= 1200 / 10 Then yy = 1200 / 10
                             If yy <= 0 Then yy = 0
-                            ChannelBox2.Text = yy    'X2
+                            Ele_Limit.Text = yy    'X2
                             slide_Ele_Limit.Value = yy
                         Case 7 'x3
                             If yy >= 1200 / 10 Then yy = 1200 / 10
                             If yy <= 0 Then yy = 0
-                            ChannelBox1.Text = yy    'X3
+                            Ail_Limit.Text = yy    'X3
                             slide_Ail_Limit.Value = yy
                         Case 8 'x4
                             If yy >= 1200 / 10 Then yy = 1200 / 10
                             If yy <= 0 Then yy = 0
-                            ChannelBox7.Text = yy   'X4
+                            Yaw_Rlimit.Text = yy   'X4
                             slide_Yaw_Rlimit.Value = yy
                         Case 9 'x5
                             ' This limit arrives positive and is shown negated, clamped to
@@ -232,7 +232,7 @@ Partial Public Class Form2
                             yy = yy * -1
                             If yy >= 0 Then yy = 0
                             If yy <= -1200 / 10 Then yy = -1200 / 10
-                            ChannelBox3.Text = yy    'X5
+                            Yaw_LLimit.Text = yy    'X5
                             slide_Yaw_LLimit.Value = yy
                         Case 10 'X6
                             ' The product is a Double rounded back into the Short; e.g. raw 400
@@ -240,18 +240,18 @@ Partial Public Class Form2
                             yy = yy * 0.3263
                             If yy >= 200 Then yy = 200
                             If yy <= 0 Then yy = 0
-                            ChannelBox5.Text = yy   'X6
+                            Roll_Gain.Text = yy   'X6
                             slide_Roll_Gain.Value = yy
                         Case 11 'X7
                             yy = yy * 0.3263
                             If yy >= 200 Then yy = 200
                             If yy <= 0 Then yy = 0
-                            ChannelBox6.Text = yy   'X7
+                            Ele_Gain.Text = yy   'X7
                             slide_Ele_Gain.Value = yy
                         Case 12 'X8
                             If yy >= 1200 / 10 Then yy = 1200 / 10
                             If yy <= 0 Then yy = 0
-                            ChannelBox8.Text = yy   'X8
+                            Yaw_Gain.Text = yy   'X8
                             slide_Yaw_Gain.Value = yy
                     End Select
 
@@ -304,10 +304,10 @@ Partial Public Class Form2
             ' Checksum 
 
             Roll_EXP_Level.Text = rec_data_buffer(&H0)  '00  橫滾EXP/非EXP
-            Setting02TextBox.Text = rec_data_buffer(&H1)          '01  pitch  EXP/非EXP
+            Ele_EXP_Level.Text = rec_data_buffer(&H1)          '01  pitch  EXP/非EXP
             P1_t03.Text = rec_data_buffer(&H2)          ' 02 升降
             P1_t13.Text = rec_data_buffer(&H3)          ' 03 尾螺旋漿
-            ThrottleTrimBox.Text = rec_data_buffer(&H4)          ' 04 UPDATA
+            P1_t04.Text = rec_data_buffer(&H4)          ' 04 UPDATA
             ' Byte 4 is kept aside, and Pro_value_Click writes it back unchanged instead of taking
             ' it from the text box.
             check_update = rec_data_buffer(&H4)
@@ -325,9 +325,9 @@ Partial Public Class Form2
             Roll_Ele_Comp.Text = rec_data_buffer(&HD)       ' 尾螺旋漿PFLIPPER_P
 
             Ele_Cmd.Text = rec_data_buffer(&HE)       '方向控制輸出指令
-            ElevatorPTextBox.Text = rec_data_buffer(&HF)        '方向FLIPPER_P
-            ElevatorITextBox.Text = rec_data_buffer(&H10)         '方向FLIPPER_I
-            ElevatorDTextBox.Text = rec_data_buffer(&H11)          '方向FLIPPER_D
+            Ele_P.Text = rec_data_buffer(&HF)        '方向FLIPPER_P
+            Ele_I.Text = rec_data_buffer(&H10)         '方向FLIPPER_I
+            Ele_D.Text = rec_data_buffer(&H11)          '方向FLIPPER_D
 
             Yaw_Cmd.Text = rec_data_buffer(&H12)      '擺振輸出指令
             Yaw_P.Text = rec_data_buffer(&H13)        ' 擺振FLIPPER_P
@@ -339,7 +339,7 @@ Partial Public Class Form2
             Piro_Opt.Text = rec_data_buffer(&H17)          '翻轉選項
             Bell_Delay.Text = rec_data_buffer(&H18)          '翻轉選項
 
-            PitchTrimBox.Text = rec_data_buffer(&H19)          'CHECK_SUM    
+            Check_Sum.Text = rec_data_buffer(&H19)          'CHECK_SUM    
 
             Dim per_check_sum(0) As UInt32
             per_check_sum(0) = 0
@@ -388,9 +388,9 @@ Partial Public Class Form2
 
         Dim Tmp_string(25) As String
         Tmp_string(0) = ErrorProvider1.GetError(Roll_EXP_Level)
-        Tmp_string(1) = ErrorProvider1.GetError(Setting02TextBox)
+        Tmp_string(1) = ErrorProvider1.GetError(Ele_EXP_Level)
         Tmp_string(2) = ErrorProvider1.GetError(P1_t03)
-        Tmp_string(3) = ErrorProvider1.GetError(ThrottleTrimBox)
+        Tmp_string(3) = ErrorProvider1.GetError(P1_t04)
 
         Tmp_string(4) = ErrorProvider1.GetError(Back)
         Tmp_string(5) = ErrorProvider1.GetError(Roll_Ele_Comp)
@@ -405,9 +405,9 @@ Partial Public Class Form2
         Tmp_string(12) = ErrorProvider1.GetError(P1_t13)
 
         Tmp_string(13) = ErrorProvider1.GetError(Ele_Cmd)
-        Tmp_string(14) = ErrorProvider1.GetError(ElevatorPTextBox)
-        Tmp_string(15) = ErrorProvider1.GetError(ElevatorITextBox)
-        Tmp_string(16) = ErrorProvider1.GetError(ElevatorDTextBox)
+        Tmp_string(14) = ErrorProvider1.GetError(Ele_P)
+        Tmp_string(15) = ErrorProvider1.GetError(Ele_I)
+        Tmp_string(16) = ErrorProvider1.GetError(Ele_D)
 
         Tmp_string(17) = ErrorProvider1.GetError(Bell_Delay)
 
@@ -419,7 +419,7 @@ Partial Public Class Form2
         Tmp_string(22) = ErrorProvider1.GetError(Yaw_Comp)
         Tmp_string(23) = ErrorProvider1.GetError(P1_t24)
         Tmp_string(24) = ErrorProvider1.GetError(Piro_Opt)
-        Tmp_string(25) = ErrorProvider1.GetError(PitchTrimBox)
+        Tmp_string(25) = ErrorProvider1.GetError(Check_Sum)
         Dim u0 As UInt16
 
 
@@ -488,7 +488,7 @@ Partial Public Class Form2
         ' Byte order matches rec_data_25byte, so a block that is read and written back lands in
         ' the same slots. Each Text must convert to a Byte (0–255) or the conversion throws.
         b(0) = Roll_EXP_Level.Text
-        b(1) = Setting02TextBox.Text
+        b(1) = Ele_EXP_Level.Text
         b(2) = P1_t03.Text
         b(3) = P1_t13.Text
         b(4) = check_update
@@ -505,9 +505,9 @@ Partial Public Class Form2
 
         b(13) = Roll_Ele_Comp.Text
         b(14) = Ele_Cmd.Text
-        b(15) = ElevatorPTextBox.Text
-        b(16) = ElevatorITextBox.Text
-        b(17) = ElevatorDTextBox.Text
+        b(15) = Ele_P.Text
+        b(16) = Ele_I.Text
+        b(17) = Ele_D.Text
 
         b(18) = Yaw_Cmd.Text
         b(19) = Yaw_P.Text
@@ -532,7 +532,7 @@ Partial Public Class Form2
             SerialPort.Write(b, aa, 1)
         Next
         ' Shows the sent checksum in the field that rec_data_25byte fills from byte 25.
-        PitchTrimBox.Text = per_check_sum
+        Check_Sum.Text = per_check_sum
         ' Check_Sum
 
         ' Waits up to 6 s for the reply; without one the write counts as failed.

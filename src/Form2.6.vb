@@ -44,10 +44,10 @@ Partial Public Class Form2
         ' Field order 0 to 24 must stay the same here, in Open_setting_Click and in Save_Click, or
         ' values land in the wrong boxes.
         Roll_EXP_Level.Text = CByte(recall_dataSep(0)).ToString
-        Setting02TextBox.Text = CByte(recall_dataSep(1)).ToString
+        Ele_EXP_Level.Text = CByte(recall_dataSep(1)).ToString
         P1_t03.Text = CByte(recall_dataSep(2)).ToString
         P1_t13.Text = CByte(recall_dataSep(3)).ToString
-        ThrottleTrimBox.Text = CByte(recall_dataSep(4)).ToString
+        P1_t04.Text = CByte(recall_dataSep(4)).ToString
         Back.Text = CByte(recall_dataSep(5)).ToString
         Hiller.Text = CByte(recall_dataSep(6)).ToString
         Bell.Text = CByte(recall_dataSep(7)).ToString
@@ -60,9 +60,9 @@ Partial Public Class Form2
         Roll_Ele_Comp.Text = CByte(recall_dataSep(13)).ToString
 
         Ele_Cmd.Text = CByte(recall_dataSep(14)).ToString
-        ElevatorPTextBox.Text = CByte(recall_dataSep(15)).ToString
-        ElevatorITextBox.Text = CByte(recall_dataSep(16)).ToString
-        ElevatorDTextBox.Text = CByte(recall_dataSep(17)).ToString
+        Ele_P.Text = CByte(recall_dataSep(15)).ToString
+        Ele_I.Text = CByte(recall_dataSep(16)).ToString
+        Ele_D.Text = CByte(recall_dataSep(17)).ToString
 
         Yaw_Cmd.Text = CByte(recall_dataSep(18)).ToString
         Yaw_P.Text = CByte(recall_dataSep(19)).ToString
@@ -84,11 +84,11 @@ Partial Public Class Form2
         slide_Roll_EXP_Level.Value = CInt(Roll_EXP_Level.Text)
 
         slide_Ele_Cmd.Value = CInt(Ele_Cmd.Text)
-        slide_Ele_P.Value = CInt(ElevatorPTextBox.Text)
-        slide_Ele_I.Value = CInt(ElevatorITextBox.Text)
-        slide_Ele_D.Value = CInt(ElevatorDTextBox.Text)
+        slide_Ele_P.Value = CInt(Ele_P.Text)
+        slide_Ele_I.Value = CInt(Ele_I.Text)
+        slide_Ele_D.Value = CInt(Ele_D.Text)
 
-        slide32.Value = CInt(Setting02TextBox.Text)
+        slide32.Value = CInt(Ele_EXP_Level.Text)
 
         slide_Yaw_Cmd.Value = CInt(Yaw_Cmd.Text)
         slide_Yaw_P.Value = CInt(Yaw_P.Text)
@@ -182,10 +182,10 @@ Partial Public Class Form2
             ' CByte accepts only whole numbers 0 to 255. A failure partway leaves the earlier
             ' boxes already overwritten and skips FoneBlack, so they stay red.
             Roll_EXP_Level.Text = CByte(dataSep(0)).ToString
-            Setting02TextBox.Text = CByte(dataSep(1)).ToString
+            Ele_EXP_Level.Text = CByte(dataSep(1)).ToString
             P1_t03.Text = CByte(dataSep(2)).ToString
             P1_t13.Text = CByte(dataSep(3)).ToString
-            ThrottleTrimBox.Text = CByte(dataSep(4)).ToString
+            P1_t04.Text = CByte(dataSep(4)).ToString
 
             Back.Text = CByte(dataSep(5)).ToString
             Hiller.Text = CByte(dataSep(6)).ToString
@@ -199,9 +199,9 @@ Partial Public Class Form2
             Roll_Ele_Comp.Text = CByte(dataSep(13)).ToString
 
             Ele_Cmd.Text = CByte(dataSep(14)).ToString
-            ElevatorPTextBox.Text = CByte(dataSep(15)).ToString
-            ElevatorITextBox.Text = CByte(dataSep(16)).ToString
-            ElevatorDTextBox.Text = CByte(dataSep(17)).ToString
+            Ele_P.Text = CByte(dataSep(15)).ToString
+            Ele_I.Text = CByte(dataSep(16)).ToString
+            Ele_D.Text = CByte(dataSep(17)).ToString
 
             Yaw_Cmd.Text = CByte(dataSep(18)).ToString
             Yaw_P.Text = CByte(dataSep(19)).ToString
@@ -230,11 +230,11 @@ Partial Public Class Form2
             dataSep(0) = CByte(Roll_EXP_Level.Text)
 
 
-            dataSep(1) = CByte(Setting02TextBox.Text)
+            dataSep(1) = CByte(Ele_EXP_Level.Text)
 
             dataSep(2) = CByte(P1_t03.Text)
             dataSep(3) = CByte(P1_t13.Text)
-            dataSep(4) = CByte(ThrottleTrimBox.Text)
+            dataSep(4) = CByte(P1_t04.Text)
 
             dataSep(5) = CByte(Back.Text)
             dataSep(6) = CByte(Hiller.Text)
@@ -248,9 +248,9 @@ Partial Public Class Form2
             dataSep(13) = CByte(Roll_Ele_Comp.Text)
 
             dataSep(14) = CByte(Ele_Cmd.Text)
-            dataSep(15) = CByte(ElevatorPTextBox.Text)
-            dataSep(16) = CByte(ElevatorITextBox.Text)
-            dataSep(17) = CByte(ElevatorDTextBox.Text)
+            dataSep(15) = CByte(Ele_P.Text)
+            dataSep(16) = CByte(Ele_I.Text)
+            dataSep(17) = CByte(Ele_D.Text)
 
             dataSep(18) = CByte(Yaw_Cmd.Text)
             dataSep(19) = CByte(Yaw_P.Text)
@@ -295,10 +295,10 @@ Partial Public Class Form2
         Roll_D.ForeColor = Color.Black
         Roll_EXP_Level.ForeColor = Color.Black
         Ele_Cmd.ForeColor = Color.Black
-        ElevatorPTextBox.ForeColor = Color.Black
-        ElevatorITextBox.ForeColor = Color.Black
-        ElevatorDTextBox.ForeColor = Color.Black
-        Setting02TextBox.ForeColor = Color.Black
+        Ele_P.ForeColor = Color.Black
+        Ele_I.ForeColor = Color.Black
+        Ele_D.ForeColor = Color.Black
+        Ele_EXP_Level.ForeColor = Color.Black
         Yaw_Cmd.ForeColor = Color.Black
         Yaw_P.ForeColor = Color.Black
         Yaw_I.ForeColor = Color.Black
@@ -329,10 +329,10 @@ Partial Public Class Form2
         flag = flag And Roll_D.ForeColor.Equals(Color.Black)
         flag = flag And Roll_EXP_Level.ForeColor.Equals(Color.Black)
         flag = flag And Ele_Cmd.ForeColor.Equals(Color.Black)
-        flag = flag And ElevatorPTextBox.ForeColor.Equals(Color.Black)
-        flag = flag And ElevatorITextBox.ForeColor.Equals(Color.Black)
-        flag = flag And ElevatorDTextBox.ForeColor.Equals(Color.Black)
-        flag = flag And Setting02TextBox.ForeColor.Equals(Color.Black)
+        flag = flag And Ele_P.ForeColor.Equals(Color.Black)
+        flag = flag And Ele_I.ForeColor.Equals(Color.Black)
+        flag = flag And Ele_D.ForeColor.Equals(Color.Black)
+        flag = flag And Ele_EXP_Level.ForeColor.Equals(Color.Black)
         flag = flag And Yaw_Cmd.ForeColor.Equals(Color.Black)
         flag = flag And Yaw_P.ForeColor.Equals(Color.Black)
         flag = flag And Yaw_I.ForeColor.Equals(Color.Black)

@@ -83,118 +83,118 @@ Partial Public Class Form2
         Ele_Cmd.Text = Int(slide_Ele_Cmd.Value)
     End Sub
 
-    Private Sub P1_t15_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ElevatorPTextBox.TextChanged
-        If Not IsNumeric(ElevatorPTextBox.Text) Then
-            ErrorProvider1.SetError(ElevatorPTextBox, "Not a numeric value.")
+    Private Sub P1_t15_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_P.TextChanged
+        If Not IsNumeric(Ele_P.Text) Then
+            ErrorProvider1.SetError(Ele_P, "Not a numeric value.")
             Pro_value.Enabled = False
         Else
-            ErrorProvider1.SetError(ElevatorPTextBox, "")
+            ErrorProvider1.SetError(Ele_P, "")
             Pro_value.Enabled = True
             alarm07.Visible = False
         End If
         Try
             Dim aa01 As Double
-            aa01 = Int(ElevatorPTextBox.Text)
+            aa01 = Int(Ele_P.Text)
             If aa01 < 30 Or aa01 > 100 Then
-                ErrorProvider1.SetError(ElevatorPTextBox, "Over Range.")
+                ErrorProvider1.SetError(Ele_P, "Over Range.")
                 Pro_value.Enabled = False
                 alarm07.Visible = True
             End If
-            ElevatorPTextBox.ForeColor = Color.Red
-            slide_Ele_P.Value = Int(ElevatorPTextBox.Text)
+            Ele_P.ForeColor = Color.Red
+            slide_Ele_P.Value = Int(Ele_P.Text)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub slide21_ValueChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Ele_P.ValueChanged
-        ElevatorPTextBox.ForeColor = Color.Red
-        ElevatorPTextBox.Text = Int(slide_Ele_P.Value)
+        Ele_P.ForeColor = Color.Red
+        Ele_P.Text = Int(slide_Ele_P.Value)
     End Sub
 
-    Private Sub P1_t16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ElevatorITextBox.TextChanged
-        If Not IsNumeric(ElevatorITextBox.Text) Then
-            ErrorProvider1.SetError(ElevatorITextBox, "Not a numeric value.")
+    Private Sub P1_t16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_I.TextChanged
+        If Not IsNumeric(Ele_I.Text) Then
+            ErrorProvider1.SetError(Ele_I, "Not a numeric value.")
             Pro_value.Enabled = False
         Else
-            ErrorProvider1.SetError(ElevatorITextBox, "")
+            ErrorProvider1.SetError(Ele_I, "")
             Pro_value.Enabled = True
             alarm08.Visible = False
         End If
         Try
             Dim aa01 As Double
-            aa01 = Int(ElevatorITextBox.Text)
+            aa01 = Int(Ele_I.Text)
             If aa01 < 30 Or aa01 > 100 Then
-                ErrorProvider1.SetError(ElevatorITextBox, "Over Range.")
+                ErrorProvider1.SetError(Ele_I, "Over Range.")
                 Pro_value.Enabled = False
                 alarm08.Visible = True
             End If
-            ElevatorITextBox.ForeColor = Color.Red
-            slide_Ele_I.Value = Int(ElevatorITextBox.Text)
+            Ele_I.ForeColor = Color.Red
+            slide_Ele_I.Value = Int(Ele_I.Text)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub slide22_ValueChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Ele_I.ValueChanged
-        ElevatorITextBox.ForeColor = Color.Red
-        ElevatorITextBox.Text = Int(slide_Ele_I.Value)
+        Ele_I.ForeColor = Color.Red
+        Ele_I.Text = Int(slide_Ele_I.Value)
     End Sub
 
-    Private Sub P1_t17_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ElevatorDTextBox.TextChanged
-        If Not IsNumeric(ElevatorDTextBox.Text) Then
-            ErrorProvider1.SetError(ElevatorDTextBox, "Not a numeric value.")
+    Private Sub P1_t17_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_D.TextChanged
+        If Not IsNumeric(Ele_D.Text) Then
+            ErrorProvider1.SetError(Ele_D, "Not a numeric value.")
             Pro_value.Enabled = False
         Else
-            ErrorProvider1.SetError(ElevatorDTextBox, "")
+            ErrorProvider1.SetError(Ele_D, "")
             Pro_value.Enabled = True
             alarm09.Visible = False
         End If
         Try
             Dim aa01 As Double
-            aa01 = Int(ElevatorDTextBox.Text)
+            aa01 = Int(Ele_D.Text)
             ' The D gains accept 0 to 100 inclusive, so 0 is a valid entry.
             If aa01 < 0 Or aa01 > 100 Then
-                ErrorProvider1.SetError(ElevatorDTextBox, "Over Range.")
+                ErrorProvider1.SetError(Ele_D, "Over Range.")
                 Pro_value.Enabled = False
                 alarm09.Visible = True
             End If
-            ElevatorDTextBox.ForeColor = Color.Red
-            slide_Ele_D.Value = Int(ElevatorDTextBox.Text)
+            Ele_D.ForeColor = Color.Red
+            slide_Ele_D.Value = Int(Ele_D.Text)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub slide23_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Ele_D.ValueChanged
-        ElevatorDTextBox.ForeColor = Color.Red
-        ElevatorDTextBox.Text = Int(slide_Ele_D.Value)
+        Ele_D.ForeColor = Color.Red
+        Ele_D.Text = Int(slide_Ele_D.Value)
     End Sub
 
-    Private Sub P1_t02_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Setting02TextBox.TextChanged
-        If Not IsNumeric(Setting02TextBox.Text) Then
-            ErrorProvider1.SetError(Setting02TextBox, "Not a numeric value.")
+    Private Sub P1_t02_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_EXP_Level.TextChanged
+        If Not IsNumeric(Ele_EXP_Level.Text) Then
+            ErrorProvider1.SetError(Ele_EXP_Level, "Not a numeric value.")
             Pro_value.Enabled = False
         Else
-            ErrorProvider1.SetError(Setting02TextBox, "")
+            ErrorProvider1.SetError(Ele_EXP_Level, "")
             Pro_value.Enabled = True
             alarm10.Visible = False
         End If
         Try
             Dim aa01 As Double
-            aa01 = Int(Setting02TextBox.Text)
-            ' Setting02TextBox shares the 0 to 5 range with Roll_EXP_Level. Its slider is slide32.
+            aa01 = Int(Ele_EXP_Level.Text)
+            ' Ele_EXP_Level shares the 0 to 5 range with Roll_EXP_Level. Its slider is slide32.
             If aa01 < 0 Or aa01 > 5 Then
-                ErrorProvider1.SetError(Setting02TextBox, "Over Range.")
+                ErrorProvider1.SetError(Ele_EXP_Level, "Over Range.")
                 Pro_value.Enabled = False
                 alarm10.Visible = True
             End If
-            Setting02TextBox.ForeColor = Color.Red
-            slide32.Value = Int(Setting02TextBox.Text)
+            Ele_EXP_Level.ForeColor = Color.Red
+            slide32.Value = Int(Ele_EXP_Level.Text)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub slide32_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide32.ValueChanged
-        Setting02TextBox.ForeColor = Color.Red
-        Setting02TextBox.Text = Int(slide32.Value)
+        Ele_EXP_Level.ForeColor = Color.Red
+        Ele_EXP_Level.Text = Int(slide32.Value)
     End Sub
 
     Private Sub P1_t19_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_Cmd.TextChanged

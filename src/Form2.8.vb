@@ -101,13 +101,13 @@ Partial Public Class Form2
                 ' The flag is preset to the opposite of the wanted state because PictureBox3_Click
                 ' toggles it first. Text "1" sets True, the click flips it to False, and the on
                 ' state shows. Presetting False here would show the off state.
-                _flagOne = True
+                P3box_flg = True
                 ' PictureBox3_Click writes back the value already in P1_t03, so this nested call
                 ' reapplies the state instead of reversing it.
                 PictureBox3_Click(sender, e)
             End If
             If Int(P1_t03.Text) = 0 Then
-                _flagOne = False
+                P3box_flg = False
                 PictureBox3_Click(sender, e)
             End If
         Catch ex As Exception
@@ -133,11 +133,11 @@ Partial Public Class Form2
             ' Same preset-then-toggle rule as P1_t03. Text "1" sets True, and PictureBox4_Click
             ' flips it to False and shows the on state.
             If Int(P1_t13.Text) = 1 Then
-                _flagTwo = True
+                P4box_flg = True
                 PictureBox4_Click(sender, e)
             End If
             If Int(P1_t13.Text) = 0 Then
-                _flagTwo = False
+                P4box_flg = False
                 PictureBox4_Click(sender, e)
             End If
         Catch ex As Exception
@@ -166,8 +166,8 @@ Partial Public Class Form2
         ' A user click toggles first, so the switch moves to the other state. The write to
         ' P1_t03.Text below changes the text, which raises P1_t03_TextChanged. That handler
         ' presets the flag and calls back here, landing on the same state.
-        _flagOne = Not _flagOne
-        If _flagOne = False Then
+        P3box_flg = Not P3box_flg
+        If P3box_flg = False Then
             PictureBox3.BackgroundImage = My.Resources._on
             ' The integer becomes the text "1" by implicit conversion.
             P1_t03.Text = 1
@@ -190,8 +190,8 @@ Partial Public Class Form2
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         ' Same toggle-first rule as PictureBox3_Click. The write to P1_t13.Text calls back through
         ' P1_t13_TextChanged and lands on the same state.
-        _flagTwo = Not _flagTwo
-        If _flagTwo = False Then
+        P4box_flg = Not P4box_flg
+        If P4box_flg = False Then
             PictureBox4.BackgroundImage = My.Resources._on
             P1_t13.Text = 1
             slide_Bell_Delay.Appearance.BackColor = Color.DodgerBlue
@@ -458,22 +458,22 @@ Partial Public Class Form2
 
     End Sub
     Private Sub Label74_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Main_12_6.MouseHover
-        ' The choice follows the exact text of ElevatorReverseBox. Other text leaves PictureBox2
+        ' The choice follows the exact text of Ele_Rev. Other text leaves PictureBox2
         ' unchanged.
-        If (ElevatorReverseBox.Text = "正向") Then
+        If (Ele_Rev.Text = "正向") Then
             PictureBox2.Image = My.Resources._3g_g03
         End If
-        If (ElevatorReverseBox.Text = "反向") Then
+        If (Ele_Rev.Text = "反向") Then
             PictureBox2.Image = My.Resources._3g_r03
         End If
         PictureBox29.Image = My.Resources.icon_6_10
 
     End Sub
-    Private Sub _3G10_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ElevatorReverseBox.MouseHover
-        If (ElevatorReverseBox.Text = "正向") Then
+    Private Sub _3G10_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_Rev.MouseHover
+        If (Ele_Rev.Text = "正向") Then
             PictureBox2.Image = My.Resources._3g_g03
         End If
-        If (ElevatorReverseBox.Text = "反向") Then
+        If (Ele_Rev.Text = "反向") Then
             PictureBox2.Image = My.Resources._3g_r03
         End If
         PictureBox29.Image = My.Resources.icon_6_10
@@ -483,7 +483,7 @@ Partial Public Class Form2
         reload_ini_pic()
 
     End Sub
-    Private Sub _3G10_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ElevatorReverseBox.MouseLeave
+    Private Sub _3G10_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_Rev.MouseLeave
         reload_ini_pic()
 
     End Sub
@@ -579,22 +579,22 @@ Partial Public Class Form2
 
     End Sub
     Private Sub Label73_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Main_12_15.MouseHover
-        ' The choice follows the exact text of YawReverseBox. Other text leaves PictureBox2
+        ' The choice follows the exact text of Yaw_Rev. Other text leaves PictureBox2
         ' unchanged.
-        If (YawReverseBox.Text = "正向") Then
+        If (Yaw_Rev.Text = "正向") Then
             PictureBox2.Image = My.Resources._3g_g03
         End If
-        If (YawReverseBox.Text = "反向") Then
+        If (Yaw_Rev.Text = "反向") Then
             PictureBox2.Image = My.Resources._3g_r03
         End If
         PictureBox29.Image = My.Resources.icon_6_15
 
     End Sub
-    Private Sub _3G15_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles YawReverseBox.MouseHover
-        If (YawReverseBox.Text = "正向") Then
+    Private Sub _3G15_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_Rev.MouseHover
+        If (Yaw_Rev.Text = "正向") Then
             PictureBox2.Image = My.Resources._3g_g03
         End If
-        If (YawReverseBox.Text = "反向") Then
+        If (Yaw_Rev.Text = "反向") Then
             PictureBox2.Image = My.Resources._3g_r03
         End If
         PictureBox29.Image = My.Resources.icon_6_15
@@ -604,17 +604,17 @@ Partial Public Class Form2
         reload_ini_pic()
 
     End Sub
-    Private Sub _3G15_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles YawReverseBox.MouseLeave
+    Private Sub _3G15_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_Rev.MouseLeave
         reload_ini_pic()
 
     End Sub
     Private Sub Label72_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Main_12_16.MouseHover
-        ' The choice follows the exact text of E250TextBox. Other text leaves PictureBox2
+        ' The choice follows the exact text of E250. Other text leaves PictureBox2
         ' unchanged.
-        If (E250TextBox.Text = "大") Then
+        If (E250.Text = "大") Then
             PictureBox2.Image = My.Resources._3g_g05
         End If
-        If (E250TextBox.Text = "小") Then
+        If (E250.Text = "小") Then
             PictureBox2.Image = My.Resources._3g_r05
         End If
         PictureBox29.Image = My.Resources.icon_6_16

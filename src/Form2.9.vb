@@ -15,11 +15,11 @@ Partial Public Class Form2
     ''' The preview depends on the exact box text. Text other than these two characters leaves
     ''' PictureBox2 showing its current image.
     ''' </summary>
-    Private Sub _3G16_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E250TextBox.MouseHover
-        If E250TextBox.Text = "大" Then
+    Private Sub _3G16_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles E250.MouseHover
+        If E250.Text = "大" Then
             PictureBox2.Image = My.Resources._3g_g05
         End If
-        If E250TextBox.Text = "小" Then
+        If E250.Text = "小" Then
             PictureBox2.Image = My.Resources._3g_r05
         End If
         PictureBox29.Image = My.Resources.icon_6_16
@@ -30,7 +30,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub _3G16_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles E250TextBox.MouseLeave
+    Private Sub _3G16_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles E250.MouseLeave
         Call reload_ini_pic()
     End Sub
     '---------mouse leave -will reload_ini_pic  ------ ''
@@ -448,9 +448,7 @@ Partial Public Class Form2
         Tip_Yaw_I = My.Resources.Tw.Tip_Yaw_I
         Tip_Yaw_D = My.Resources.Tw.Tip_Yaw_D
         Tip_Yaw_Comp = My.Resources.Tw.Tip_Yaw_Comp
-        ' Field and resource names differ here and for PbTip3/4, E250Tip, Tip_net_update and the
-        ' MSBox titles. Match them by this list, not by name.
-        RudderAccTip2 = My.Resources.Tw.Tip_Rud_Acc_2
+        Tip_Rud_Acc_2 = My.Resources.Tw.Tip_Rud_Acc_2
 
 
         Tip_Hiller = My.Resources.Tw.Tip_Hiller
@@ -460,8 +458,8 @@ Partial Public Class Form2
         Tip_Roll_Ele_Comp = My.Resources.Tw.Tip_Roll_Ele_Comp
         Tip_Piro_Opt = My.Resources.Tw.Tip_Piro_Opt
         Tip_Bell_Delay = My.Resources.Tw.Tip_Bell_Delay
-        PbTip3 = My.Resources.Tw.Tip_PB_3
-        PbTip4 = My.Resources.Tw.Tip_PB_4
+        Tip_PB_3 = My.Resources.Tw.Tip_PB_3
+        Tip_PB_4 = My.Resources.Tw.Tip_PB_4
 
 
         Tip_connect = My.Resources.Tw.Tip_connect
@@ -498,7 +496,7 @@ Partial Public Class Form2
         Tip_Digital = My.Resources.Tw.Tip_Digital
         Tip_Yaw_Rev = My.Resources.Tw.Tip_Yaw_Rev
 
-        E250Tip = My.Resources.Tw.Tip_E250
+        Tip_E250 = My.Resources.Tw.Tip_E250
     End Sub
 
 #End Region

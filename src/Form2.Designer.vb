@@ -42,19 +42,19 @@ Partial Class Form2
         Me.slide_Ele_Cmd = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.alarm06 = New System.Windows.Forms.Label
         Me.Main_8_2 = New System.Windows.Forms.Label
-        Me.ElevatorPTextBox = New System.Windows.Forms.TextBox
+        Me.Ele_P = New System.Windows.Forms.TextBox
         Me.slide_Ele_P = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.alarm07 = New System.Windows.Forms.Label
         Me.Main_8_3 = New System.Windows.Forms.Label
-        Me.ElevatorITextBox = New System.Windows.Forms.TextBox
+        Me.Ele_I = New System.Windows.Forms.TextBox
         Me.slide_Ele_I = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.alarm08 = New System.Windows.Forms.Label
         Me.Main_8_4 = New System.Windows.Forms.Label
-        Me.ElevatorDTextBox = New System.Windows.Forms.TextBox
+        Me.Ele_D = New System.Windows.Forms.TextBox
         Me.slide_Ele_D = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.alarm09 = New System.Windows.Forms.Label
         Me.Main_8_5 = New System.Windows.Forms.Label
-        Me.Setting02TextBox = New System.Windows.Forms.TextBox
+        Me.Ele_EXP_Level = New System.Windows.Forms.TextBox
         Me.slide32 = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.alarm10 = New System.Windows.Forms.Label
         Me.Main_9_1 = New System.Windows.Forms.Label
@@ -126,37 +126,37 @@ Partial Class Form2
         Me.slide_Yaw_Rate = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.Main_12_1 = New System.Windows.Forms.Label
-        Me.ChannelBox1 = New System.Windows.Forms.TextBox
+        Me.Ail_Limit = New System.Windows.Forms.TextBox
         Me.slide_Ail_Limit = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_2 = New System.Windows.Forms.Label
-        Me.ChannelBox2 = New System.Windows.Forms.TextBox
+        Me.Ele_Limit = New System.Windows.Forms.TextBox
         Me.slide_Ele_Limit = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_3 = New System.Windows.Forms.Label
-        Me.ChannelBox3 = New System.Windows.Forms.TextBox
+        Me.Yaw_LLimit = New System.Windows.Forms.TextBox
         Me.slide_Yaw_LLimit = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_4 = New System.Windows.Forms.Label
-        Me.ChannelBox4 = New System.Windows.Forms.TextBox
+        Me.Yaw_Dly = New System.Windows.Forms.TextBox
         Me.slide_Yaw_Dly = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_9 = New System.Windows.Forms.Label
-        Me.ChannelBox5 = New System.Windows.Forms.TextBox
+        Me.Roll_Gain = New System.Windows.Forms.TextBox
         Me.slide_Roll_Gain = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_10 = New System.Windows.Forms.Label
-        Me.ChannelBox6 = New System.Windows.Forms.TextBox
+        Me.Ele_Gain = New System.Windows.Forms.TextBox
         Me.slide_Ele_Gain = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_11 = New System.Windows.Forms.Label
-        Me.ChannelBox7 = New System.Windows.Forms.TextBox
+        Me.Yaw_Rlimit = New System.Windows.Forms.TextBox
         Me.slide_Yaw_Rlimit = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_12 = New System.Windows.Forms.Label
-        Me.ChannelBox8 = New System.Windows.Forms.TextBox
+        Me.Yaw_Gain = New System.Windows.Forms.TextBox
         Me.slide_Yaw_Gain = New Infragistics.Win.UltraWinEditors.UltraTrackBar
         Me.Main_12_5 = New System.Windows.Forms.Label
         Me.Roll_Rev = New System.Windows.Forms.TextBox
         Me.Main_12_6 = New System.Windows.Forms.Label
-        Me.ElevatorReverseBox = New System.Windows.Forms.TextBox
+        Me.Ele_Rev = New System.Windows.Forms.TextBox
         Me.Main_12_15 = New System.Windows.Forms.Label
-        Me.YawReverseBox = New System.Windows.Forms.TextBox
+        Me.Yaw_Rev = New System.Windows.Forms.TextBox
         Me.Main_12_16 = New System.Windows.Forms.Label
-        Me.E250TextBox = New System.Windows.Forms.TextBox
+        Me.E250 = New System.Windows.Forms.TextBox
         Me.Main_12_14 = New System.Windows.Forms.Label
         Me.Digital = New System.Windows.Forms.TextBox
         Me.Main_12_13 = New System.Windows.Forms.Label
@@ -177,9 +177,9 @@ Partial Class Form2
         Me.Lab_Status = New System.Windows.Forms.Label
         Me.PictureBox29 = New System.Windows.Forms.PictureBox
         Me.Label9 = New System.Windows.Forms.Label
-        Me.ThrottleTrimBox = New System.Windows.Forms.TextBox
+        Me.P1_t04 = New System.Windows.Forms.TextBox
         Me.Label33 = New System.Windows.Forms.Label
-        Me.PitchTrimBox = New System.Windows.Forms.TextBox
+        Me.Check_Sum = New System.Windows.Forms.TextBox
         Me.Label26 = New System.Windows.Forms.Label
         Me.P2_start = New System.Windows.Forms.Label
         Me.Label53 = New System.Windows.Forms.Label
@@ -316,19 +316,19 @@ Partial Class Form2
         Me.UltraTabPageControl17.Controls.Add(Me.slide_Ele_Cmd)
         Me.UltraTabPageControl17.Controls.Add(Me.alarm06)
         Me.UltraTabPageControl17.Controls.Add(Me.Main_8_2)
-        Me.UltraTabPageControl17.Controls.Add(Me.ElevatorPTextBox)
+        Me.UltraTabPageControl17.Controls.Add(Me.Ele_P)
         Me.UltraTabPageControl17.Controls.Add(Me.slide_Ele_P)
         Me.UltraTabPageControl17.Controls.Add(Me.alarm07)
         Me.UltraTabPageControl17.Controls.Add(Me.Main_8_3)
-        Me.UltraTabPageControl17.Controls.Add(Me.ElevatorITextBox)
+        Me.UltraTabPageControl17.Controls.Add(Me.Ele_I)
         Me.UltraTabPageControl17.Controls.Add(Me.slide_Ele_I)
         Me.UltraTabPageControl17.Controls.Add(Me.alarm08)
         Me.UltraTabPageControl17.Controls.Add(Me.Main_8_4)
-        Me.UltraTabPageControl17.Controls.Add(Me.ElevatorDTextBox)
+        Me.UltraTabPageControl17.Controls.Add(Me.Ele_D)
         Me.UltraTabPageControl17.Controls.Add(Me.slide_Ele_D)
         Me.UltraTabPageControl17.Controls.Add(Me.alarm09)
         Me.UltraTabPageControl17.Controls.Add(Me.Main_8_5)
-        Me.UltraTabPageControl17.Controls.Add(Me.Setting02TextBox)
+        Me.UltraTabPageControl17.Controls.Add(Me.Ele_EXP_Level)
         Me.UltraTabPageControl17.Controls.Add(Me.slide32)
         Me.UltraTabPageControl17.Controls.Add(Me.alarm10)
         Me.UltraTabPageControl17.Text = "Main_group_07"
@@ -424,37 +424,37 @@ Partial Class Form2
         'UltraTabPageControl21
         '
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_1)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox1)
+        Me.UltraTabPageControl21.Controls.Add(Me.Ail_Limit)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Ail_Limit)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_2)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox2)
+        Me.UltraTabPageControl21.Controls.Add(Me.Ele_Limit)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Ele_Limit)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_3)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox3)
+        Me.UltraTabPageControl21.Controls.Add(Me.Yaw_LLimit)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Yaw_LLimit)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_4)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox4)
+        Me.UltraTabPageControl21.Controls.Add(Me.Yaw_Dly)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Yaw_Dly)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_9)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox5)
+        Me.UltraTabPageControl21.Controls.Add(Me.Roll_Gain)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Roll_Gain)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_10)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox6)
+        Me.UltraTabPageControl21.Controls.Add(Me.Ele_Gain)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Ele_Gain)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_11)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox7)
+        Me.UltraTabPageControl21.Controls.Add(Me.Yaw_Rlimit)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Yaw_Rlimit)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_12)
-        Me.UltraTabPageControl21.Controls.Add(Me.ChannelBox8)
+        Me.UltraTabPageControl21.Controls.Add(Me.Yaw_Gain)
         Me.UltraTabPageControl21.Controls.Add(Me.slide_Yaw_Gain)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_5)
         Me.UltraTabPageControl21.Controls.Add(Me.Roll_Rev)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_6)
-        Me.UltraTabPageControl21.Controls.Add(Me.ElevatorReverseBox)
+        Me.UltraTabPageControl21.Controls.Add(Me.Ele_Rev)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_15)
-        Me.UltraTabPageControl21.Controls.Add(Me.YawReverseBox)
+        Me.UltraTabPageControl21.Controls.Add(Me.Yaw_Rev)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_16)
-        Me.UltraTabPageControl21.Controls.Add(Me.E250TextBox)
+        Me.UltraTabPageControl21.Controls.Add(Me.E250)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_14)
         Me.UltraTabPageControl21.Controls.Add(Me.Digital)
         Me.UltraTabPageControl21.Controls.Add(Me.Main_12_13)
@@ -717,12 +717,12 @@ Partial Class Form2
         Me.Main_8_2.Name = "Main_8_2"
         Me.Main_8_2.TabIndex = 34
         '
-        'ElevatorPTextBox
+        'Ele_P
         '
-        Me.ElevatorPTextBox.Location = New System.Drawing.Point(225, 78)
-        Me.ElevatorPTextBox.Size = New System.Drawing.Size(50, 22)
-        Me.ElevatorPTextBox.Name = "ElevatorPTextBox"
-        Me.ElevatorPTextBox.TabIndex = 35
+        Me.Ele_P.Location = New System.Drawing.Point(225, 78)
+        Me.Ele_P.Size = New System.Drawing.Size(50, 22)
+        Me.Ele_P.Name = "Ele_P"
+        Me.Ele_P.TabIndex = 35
         '
         'slide_Ele_P
         '
@@ -754,12 +754,12 @@ Partial Class Form2
         Me.Main_8_3.Name = "Main_8_3"
         Me.Main_8_3.TabIndex = 38
         '
-        'ElevatorITextBox
+        'Ele_I
         '
-        Me.ElevatorITextBox.Location = New System.Drawing.Point(225, 134)
-        Me.ElevatorITextBox.Size = New System.Drawing.Size(50, 22)
-        Me.ElevatorITextBox.Name = "ElevatorITextBox"
-        Me.ElevatorITextBox.TabIndex = 39
+        Me.Ele_I.Location = New System.Drawing.Point(225, 134)
+        Me.Ele_I.Size = New System.Drawing.Size(50, 22)
+        Me.Ele_I.Name = "Ele_I"
+        Me.Ele_I.TabIndex = 39
         '
         'slide_Ele_I
         '
@@ -791,12 +791,12 @@ Partial Class Form2
         Me.Main_8_4.Name = "Main_8_4"
         Me.Main_8_4.TabIndex = 42
         '
-        'ElevatorDTextBox
+        'Ele_D
         '
-        Me.ElevatorDTextBox.Location = New System.Drawing.Point(225, 190)
-        Me.ElevatorDTextBox.Size = New System.Drawing.Size(50, 22)
-        Me.ElevatorDTextBox.Name = "ElevatorDTextBox"
-        Me.ElevatorDTextBox.TabIndex = 43
+        Me.Ele_D.Location = New System.Drawing.Point(225, 190)
+        Me.Ele_D.Size = New System.Drawing.Size(50, 22)
+        Me.Ele_D.Name = "Ele_D"
+        Me.Ele_D.TabIndex = 43
         '
         'slide_Ele_D
         '
@@ -828,12 +828,12 @@ Partial Class Form2
         Me.Main_8_5.Name = "Main_8_5"
         Me.Main_8_5.TabIndex = 46
         '
-        'Setting02TextBox
+        'Ele_EXP_Level
         '
-        Me.Setting02TextBox.Location = New System.Drawing.Point(225, 246)
-        Me.Setting02TextBox.Size = New System.Drawing.Size(50, 22)
-        Me.Setting02TextBox.Name = "Setting02TextBox"
-        Me.Setting02TextBox.TabIndex = 47
+        Me.Ele_EXP_Level.Location = New System.Drawing.Point(225, 246)
+        Me.Ele_EXP_Level.Size = New System.Drawing.Size(50, 22)
+        Me.Ele_EXP_Level.Name = "Ele_EXP_Level"
+        Me.Ele_EXP_Level.TabIndex = 47
         '
         'slide32
         '
@@ -1487,13 +1487,13 @@ Partial Class Form2
         Me.Main_12_1.Name = "Main_12_1"
         Me.Main_12_1.TabIndex = 118
         '
-        'ChannelBox1
+        'Ail_Limit
         '
-        Me.ChannelBox1.Location = New System.Drawing.Point(165, 14)
-        Me.ChannelBox1.ReadOnly = True
-        Me.ChannelBox1.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox1.Name = "ChannelBox1"
-        Me.ChannelBox1.TabIndex = 119
+        Me.Ail_Limit.Location = New System.Drawing.Point(165, 14)
+        Me.Ail_Limit.ReadOnly = True
+        Me.Ail_Limit.Size = New System.Drawing.Size(50, 22)
+        Me.Ail_Limit.Name = "Ail_Limit"
+        Me.Ail_Limit.TabIndex = 119
         '
         'slide_Ail_Limit
         '
@@ -1515,13 +1515,13 @@ Partial Class Form2
         Me.Main_12_2.Name = "Main_12_2"
         Me.Main_12_2.TabIndex = 121
         '
-        'ChannelBox2
+        'Ele_Limit
         '
-        Me.ChannelBox2.Location = New System.Drawing.Point(165, 50)
-        Me.ChannelBox2.ReadOnly = True
-        Me.ChannelBox2.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox2.Name = "ChannelBox2"
-        Me.ChannelBox2.TabIndex = 122
+        Me.Ele_Limit.Location = New System.Drawing.Point(165, 50)
+        Me.Ele_Limit.ReadOnly = True
+        Me.Ele_Limit.Size = New System.Drawing.Size(50, 22)
+        Me.Ele_Limit.Name = "Ele_Limit"
+        Me.Ele_Limit.TabIndex = 122
         '
         'slide_Ele_Limit
         '
@@ -1543,13 +1543,13 @@ Partial Class Form2
         Me.Main_12_3.Name = "Main_12_3"
         Me.Main_12_3.TabIndex = 124
         '
-        'ChannelBox3
+        'Yaw_LLimit
         '
-        Me.ChannelBox3.Location = New System.Drawing.Point(165, 86)
-        Me.ChannelBox3.ReadOnly = True
-        Me.ChannelBox3.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox3.Name = "ChannelBox3"
-        Me.ChannelBox3.TabIndex = 125
+        Me.Yaw_LLimit.Location = New System.Drawing.Point(165, 86)
+        Me.Yaw_LLimit.ReadOnly = True
+        Me.Yaw_LLimit.Size = New System.Drawing.Size(50, 22)
+        Me.Yaw_LLimit.Name = "Yaw_LLimit"
+        Me.Yaw_LLimit.TabIndex = 125
         '
         'slide_Yaw_LLimit
         '
@@ -1571,13 +1571,13 @@ Partial Class Form2
         Me.Main_12_4.Name = "Main_12_4"
         Me.Main_12_4.TabIndex = 127
         '
-        'ChannelBox4
+        'Yaw_Dly
         '
-        Me.ChannelBox4.Location = New System.Drawing.Point(165, 122)
-        Me.ChannelBox4.ReadOnly = True
-        Me.ChannelBox4.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox4.Name = "ChannelBox4"
-        Me.ChannelBox4.TabIndex = 128
+        Me.Yaw_Dly.Location = New System.Drawing.Point(165, 122)
+        Me.Yaw_Dly.ReadOnly = True
+        Me.Yaw_Dly.Size = New System.Drawing.Size(50, 22)
+        Me.Yaw_Dly.Name = "Yaw_Dly"
+        Me.Yaw_Dly.TabIndex = 128
         '
         'slide_Yaw_Dly
         '
@@ -1599,13 +1599,13 @@ Partial Class Form2
         Me.Main_12_9.Name = "Main_12_9"
         Me.Main_12_9.TabIndex = 130
         '
-        'ChannelBox5
+        'Roll_Gain
         '
-        Me.ChannelBox5.Location = New System.Drawing.Point(165, 158)
-        Me.ChannelBox5.ReadOnly = True
-        Me.ChannelBox5.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox5.Name = "ChannelBox5"
-        Me.ChannelBox5.TabIndex = 131
+        Me.Roll_Gain.Location = New System.Drawing.Point(165, 158)
+        Me.Roll_Gain.ReadOnly = True
+        Me.Roll_Gain.Size = New System.Drawing.Size(50, 22)
+        Me.Roll_Gain.Name = "Roll_Gain"
+        Me.Roll_Gain.TabIndex = 131
         '
         'slide_Roll_Gain
         '
@@ -1627,13 +1627,13 @@ Partial Class Form2
         Me.Main_12_10.Name = "Main_12_10"
         Me.Main_12_10.TabIndex = 133
         '
-        'ChannelBox6
+        'Ele_Gain
         '
-        Me.ChannelBox6.Location = New System.Drawing.Point(165, 194)
-        Me.ChannelBox6.ReadOnly = True
-        Me.ChannelBox6.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox6.Name = "ChannelBox6"
-        Me.ChannelBox6.TabIndex = 134
+        Me.Ele_Gain.Location = New System.Drawing.Point(165, 194)
+        Me.Ele_Gain.ReadOnly = True
+        Me.Ele_Gain.Size = New System.Drawing.Size(50, 22)
+        Me.Ele_Gain.Name = "Ele_Gain"
+        Me.Ele_Gain.TabIndex = 134
         '
         'slide_Ele_Gain
         '
@@ -1655,13 +1655,13 @@ Partial Class Form2
         Me.Main_12_11.Name = "Main_12_11"
         Me.Main_12_11.TabIndex = 136
         '
-        'ChannelBox7
+        'Yaw_Rlimit
         '
-        Me.ChannelBox7.Location = New System.Drawing.Point(165, 230)
-        Me.ChannelBox7.ReadOnly = True
-        Me.ChannelBox7.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox7.Name = "ChannelBox7"
-        Me.ChannelBox7.TabIndex = 137
+        Me.Yaw_Rlimit.Location = New System.Drawing.Point(165, 230)
+        Me.Yaw_Rlimit.ReadOnly = True
+        Me.Yaw_Rlimit.Size = New System.Drawing.Size(50, 22)
+        Me.Yaw_Rlimit.Name = "Yaw_Rlimit"
+        Me.Yaw_Rlimit.TabIndex = 137
         '
         'slide_Yaw_Rlimit
         '
@@ -1683,13 +1683,13 @@ Partial Class Form2
         Me.Main_12_12.Name = "Main_12_12"
         Me.Main_12_12.TabIndex = 139
         '
-        'ChannelBox8
+        'Yaw_Gain
         '
-        Me.ChannelBox8.Location = New System.Drawing.Point(165, 266)
-        Me.ChannelBox8.ReadOnly = True
-        Me.ChannelBox8.Size = New System.Drawing.Size(50, 22)
-        Me.ChannelBox8.Name = "ChannelBox8"
-        Me.ChannelBox8.TabIndex = 140
+        Me.Yaw_Gain.Location = New System.Drawing.Point(165, 266)
+        Me.Yaw_Gain.ReadOnly = True
+        Me.Yaw_Gain.Size = New System.Drawing.Size(50, 22)
+        Me.Yaw_Gain.Name = "Yaw_Gain"
+        Me.Yaw_Gain.TabIndex = 140
         '
         'slide_Yaw_Gain
         '
@@ -1727,13 +1727,13 @@ Partial Class Form2
         Me.Main_12_6.Name = "Main_12_6"
         Me.Main_12_6.TabIndex = 144
         '
-        'ElevatorReverseBox
+        'Ele_Rev
         '
-        Me.ElevatorReverseBox.Location = New System.Drawing.Point(370, 308)
-        Me.ElevatorReverseBox.ReadOnly = True
-        Me.ElevatorReverseBox.Size = New System.Drawing.Size(60, 22)
-        Me.ElevatorReverseBox.Name = "ElevatorReverseBox"
-        Me.ElevatorReverseBox.TabIndex = 145
+        Me.Ele_Rev.Location = New System.Drawing.Point(370, 308)
+        Me.Ele_Rev.ReadOnly = True
+        Me.Ele_Rev.Size = New System.Drawing.Size(60, 22)
+        Me.Ele_Rev.Name = "Ele_Rev"
+        Me.Ele_Rev.TabIndex = 145
         '
         'Main_12_15
         '
@@ -1743,13 +1743,13 @@ Partial Class Form2
         Me.Main_12_15.Name = "Main_12_15"
         Me.Main_12_15.TabIndex = 146
         '
-        'YawReverseBox
+        'Yaw_Rev
         '
-        Me.YawReverseBox.Location = New System.Drawing.Point(155, 338)
-        Me.YawReverseBox.ReadOnly = True
-        Me.YawReverseBox.Size = New System.Drawing.Size(60, 22)
-        Me.YawReverseBox.Name = "YawReverseBox"
-        Me.YawReverseBox.TabIndex = 147
+        Me.Yaw_Rev.Location = New System.Drawing.Point(155, 338)
+        Me.Yaw_Rev.ReadOnly = True
+        Me.Yaw_Rev.Size = New System.Drawing.Size(60, 22)
+        Me.Yaw_Rev.Name = "Yaw_Rev"
+        Me.Yaw_Rev.TabIndex = 147
         '
         'Main_12_16
         '
@@ -1759,13 +1759,13 @@ Partial Class Form2
         Me.Main_12_16.Name = "Main_12_16"
         Me.Main_12_16.TabIndex = 148
         '
-        'E250TextBox
+        'E250
         '
-        Me.E250TextBox.Location = New System.Drawing.Point(370, 338)
-        Me.E250TextBox.ReadOnly = True
-        Me.E250TextBox.Size = New System.Drawing.Size(60, 22)
-        Me.E250TextBox.Name = "E250TextBox"
-        Me.E250TextBox.TabIndex = 149
+        Me.E250.Location = New System.Drawing.Point(370, 338)
+        Me.E250.ReadOnly = True
+        Me.E250.Size = New System.Drawing.Size(60, 22)
+        Me.E250.Name = "E250"
+        Me.E250.TabIndex = 149
         '
         'Main_12_14
         '
@@ -1934,13 +1934,13 @@ Partial Class Form2
         Me.Label9.Name = "Label9"
         Me.Label9.TabIndex = 169
         '
-        'ThrottleTrimBox
+        'P1_t04
         '
-        Me.ThrottleTrimBox.Location = New System.Drawing.Point(680, 530)
-        Me.ThrottleTrimBox.Size = New System.Drawing.Size(40, 20)
-        Me.ThrottleTrimBox.Text = ""
-        Me.ThrottleTrimBox.Name = "ThrottleTrimBox"
-        Me.ThrottleTrimBox.TabIndex = 170
+        Me.P1_t04.Location = New System.Drawing.Point(680, 530)
+        Me.P1_t04.Size = New System.Drawing.Size(40, 20)
+        Me.P1_t04.Text = ""
+        Me.P1_t04.Name = "P1_t04"
+        Me.P1_t04.TabIndex = 170
         '
         'Label33
         '
@@ -1950,13 +1950,13 @@ Partial Class Form2
         Me.Label33.Name = "Label33"
         Me.Label33.TabIndex = 171
         '
-        'PitchTrimBox
+        'Check_Sum
         '
-        Me.PitchTrimBox.Location = New System.Drawing.Point(680, 530)
-        Me.PitchTrimBox.Size = New System.Drawing.Size(40, 20)
-        Me.PitchTrimBox.Text = ""
-        Me.PitchTrimBox.Name = "PitchTrimBox"
-        Me.PitchTrimBox.TabIndex = 172
+        Me.Check_Sum.Location = New System.Drawing.Point(680, 530)
+        Me.Check_Sum.Size = New System.Drawing.Size(40, 20)
+        Me.Check_Sum.Text = ""
+        Me.Check_Sum.Name = "Check_Sum"
+        Me.Check_Sum.TabIndex = 172
         '
         'Label26
         '
@@ -2147,9 +2147,9 @@ Partial Class Form2
         Me.Controls.Add(Me.Lab_Status)
         Me.Controls.Add(Me.PictureBox29)
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.ThrottleTrimBox)
+        Me.Controls.Add(Me.P1_t04)
         Me.Controls.Add(Me.Label33)
-        Me.Controls.Add(Me.PitchTrimBox)
+        Me.Controls.Add(Me.Check_Sum)
         Me.Controls.Add(Me.Label26)
         Me.Controls.Add(Me.P2_start)
         Me.Controls.Add(Me.Label53)
@@ -2255,11 +2255,11 @@ Partial Class Form2
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents P1_send_re As System.Windows.Forms.TextBox
     Friend WithEvents Main_8_5 As System.Windows.Forms.Label
-    Friend WithEvents ElevatorDTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ElevatorITextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ElevatorPTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_D As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_I As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_P As System.Windows.Forms.TextBox
     Friend WithEvents Ele_Cmd As System.Windows.Forms.TextBox
-    Friend WithEvents Setting02TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_EXP_Level As System.Windows.Forms.TextBox
     Friend WithEvents Main_8_4 As System.Windows.Forms.Label
     Friend WithEvents Main_8_3 As System.Windows.Forms.Label
     Friend WithEvents Main_8_2 As System.Windows.Forms.Label

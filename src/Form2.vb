@@ -189,11 +189,6 @@ Partial Public Class Form2
     Public MSBox_04_con As String
     Public MSBox_05_tile As String
     Public MSBox_05_con As String
-    ''' <summary>
-    ''' Most names after Tip_ repeat the suffix of a control on this form, as Tip_Yaw_Gain does
-    ''' slide_Yaw_Gain. RudderAccTip2, PbTip3, PbTip4 and E250Tip do not follow that pattern, so a
-    ''' search by control name will not find them.
-    ''' </summary>
     Public Tip_Roll_Cmd As String
     Public Tip_Roll_P As String
     Public Tip_Roll_I As String
@@ -210,15 +205,15 @@ Partial Public Class Form2
     Public Tip_Yaw_D As String
     Public Tip_Yaw_Comp As String
     Public Tip_Rud_Acc As String
-    Public RudderAccTip2 As String
+    Public Tip_Rud_Acc_2 As String
     Public Tip_Hiller As String
     Public Tip_Bell As String
     Public Tip_Back As String
     Public Tip_Roll_Ele_Comp As String
     Public Tip_Piro_Opt As String
     Public Tip_Bell_Delay As String
-    Public PbTip3 As String
-    Public PbTip4 As String
+    Public Tip_PB_3 As String
+    Public Tip_PB_4 As String
     Public Tip_Exper As String
     Public Tip_Normal As String
     Public Tip_Beginner As String
@@ -241,7 +236,7 @@ Partial Public Class Form2
     Public Tip_Ail_Limit As String
     Public Tip_CCPM_Normal As String
     Public Tip_Digital As String
-    Public E250Tip As String
+    Public Tip_E250 As String
     Public Tip_Ele_Gain As String
     Public Tip_Ele_Limit As String
     Public Tip_Ele_Rev As String

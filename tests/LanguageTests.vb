@@ -31,7 +31,7 @@ Public Class LanguageTests
             Assert.Equal(texts.GetString("MSBox_03_con"), main.MSBox_03_con)
             Assert.Equal(texts.GetString("Main_12_1_str_1"), main.Main_12_1_str_1)
             Assert.Equal(texts.GetString("Tip_Yaw_LLimit"), main.UltraToolTipManager1.GetUltraToolTip(main.slide_Yaw_LLimit).ToolTipText)
-            Assert.Equal(texts.GetString("Tip_E250"), main.UltraToolTipManager1.GetUltraToolTip(main.E250TextBox).ToolTipText)
+            Assert.Equal(texts.GetString("Tip_E250"), main.UltraToolTipManager1.GetUltraToolTip(main.E250).ToolTipText)
         Finally
             CloseAll()
         End Try

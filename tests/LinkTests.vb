@@ -41,10 +41,10 @@ Public Class LinkTests
                         Assert.True(main.color_check())
                         Assert.Equal("3", main.Version.Text)
                         Assert.Equal(SYTATEC.My.Resources.En.Main_12_1_str_0, main.Roll_Rev.Text)
-                        Assert.Equal(SYTATEC.My.Resources.En.Main_12_1_str_0, main.ElevatorReverseBox.Text)
+                        Assert.Equal(SYTATEC.My.Resources.En.Main_12_1_str_0, main.Ele_Rev.Text)
                         Assert.Equal(SYTATEC.My.Resources.En.Main_12_4_str_0, main.CCPM_Normal.Text)
                         Assert.Equal(main.slide_Roll_Rate.Value.ToString(), main.move2.Text)
-                        Assert.InRange(CInt(main.ChannelBox3.Text), -120, 0)
+                        Assert.InRange(CInt(main.Yaw_LLimit.Text), -120, 0)
                         Assert.True(main.Pro_value.Enabled AndAlso main.rec_setting.Enabled)
                     End Sub),
                 Act(Sub() main.CheckBox1.Checked = True),

@@ -2,9 +2,9 @@ Public Class SettingsTests
 
     ''' <summary>The 25 boxes in the order of the factory sets and the saved files.</summary>
     Private Shared Function Boxes(main As Form2) As TextBox()
-        Return {main.Roll_EXP_Level, main.Setting02TextBox, main.P1_t03, main.P1_t13, main.ThrottleTrimBox, main.Back, main.Hiller, main.Bell,
-                main.P1_t24, main.Roll_Cmd, main.Roll_P, main.Roll_I, main.Roll_D, main.Roll_Ele_Comp, main.Ele_Cmd, main.ElevatorPTextBox,
-                main.ElevatorITextBox, main.ElevatorDTextBox, main.Yaw_Cmd, main.Yaw_P, main.Yaw_I, main.Yaw_D, main.Yaw_Comp, main.Piro_Opt, main.Bell_Delay}
+        Return {main.Roll_EXP_Level, main.Ele_EXP_Level, main.P1_t03, main.P1_t13, main.P1_t04, main.Back, main.Hiller, main.Bell,
+                main.P1_t24, main.Roll_Cmd, main.Roll_P, main.Roll_I, main.Roll_D, main.Roll_Ele_Comp, main.Ele_Cmd, main.Ele_P,
+                main.Ele_I, main.Ele_D, main.Yaw_Cmd, main.Yaw_P, main.Yaw_I, main.Yaw_D, main.Yaw_Comp, main.Piro_Opt, main.Bell_Delay}
     End Function
 
     Private Shared Function Values(main As Form2) As String
