@@ -10,9 +10,7 @@ Partial Public Class Form2
         Dim SS As String
         ' Saved order is CheckBox1, CheckBox3, CheckBox2, CheckBox4; Form2_Load reads the fields
         ' back in this same order, so both must change together.
-        Dim temp As String() = {CheckBox1.Checked.ToString + ",", CheckBox3.Checked.ToString + ",", CheckBox2.Checked.ToString + ",", CheckBox4.Checked.ToString}
-
-        SS = temp(0) + temp(1) + temp(2) + temp(3)
+        SS = CheckBox1.Checked.ToString + "," + CheckBox3.Checked.ToString + "," + CheckBox2.Checked.ToString + "," + CheckBox4.Checked.ToString
 
         System.IO.File.WriteAllText("C:\My_setting\MiteTor\rev.txt", SS)
 
@@ -198,15 +196,13 @@ Partial Public Class Form2
         Dim lacValue As Short
         Dim sRecv As String
         Dim i As Integer
-        Dim totalByte As UInt16
         Dim A As FT_STATUS
-        totalByte = 0
 
         ' Device 0 is opened only to learn its COM number; the D2XX handle is closed before the
         ' same adapter is opened as a serial port.
         A = FT_Open(0, m_hPort)
 
-        If Not (A.ToString = "FT_OK") Then
+        If A <> FT_STATUS.FT_OK Then
 
             MsgBox("請將3G Updater插入USB埠，按下「連線」，再試一次")
             Exit Sub
@@ -249,9 +245,7 @@ Partial Public Class Form2
             working = True
             TextBox1.Text &= "Searcheing..." & ControlChars.CrLf
             ' Drops any bytes already waiting so the polling below sees only replies to "$".
-            sRecv = SerialPort.ReadExisting()
-
-            sRecv = ""
+            SerialPort.ReadExisting()
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
@@ -266,9 +260,9 @@ Partial Public Class Form2
             ' Sends "$" every 500 ms until one read returns exactly "G"; a read with "G" among
             ' other characters does not end the loop. After 6 s the link is closed and both
             ' buttons are disabled.
-            Dim aaaa As Integer = Environment.TickCount
+            Dim StartTime As Integer = Environment.TickCount
             Do
-                If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+                If ((Environment.TickCount - StartTime) / 1000) > 6 Then
                     PictureBox6.Image = My.Resources.v3_light_r
                     PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
                     Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
@@ -283,13 +277,8 @@ Partial Public Class Form2
 
 
                 If sRecv.Length > 0 Then
-
-                    If (sRecv.Length > 0) Then
-
-                        TextBox1.Text &= sRecv & ControlChars.CrLf
-                        Textbox1New()
-                    End If
-
+                    TextBox1.Text &= sRecv & ControlChars.CrLf
+                    Textbox1New()
                     System.Windows.Forms.Application.DoEvents()
                 End If
 

@@ -2,10 +2,9 @@ Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
     Sub rec_data()
-        Dim gg As Int64 = 0       '資料筆數
+        Dim counter As Int64 = 0       '資料筆數
 
-        Dim ii As Integer = 0
-        Dim gggg As UInt64 = 0
+        Dim frame_count As UInt64 = 0
 
         TextBox1.Text = ""
         Try
@@ -56,7 +55,7 @@ Partial Public Class Form2
                 Next
 
 
-                gggg = gggg + 1
+                frame_count = frame_count + 1
 
                 PictureBox6.Image = My.Resources.v3_light_g
                 PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
@@ -66,7 +65,7 @@ Partial Public Class Form2
                 rec_setting.Enabled = True
 
                 ' Every tenth frame the link drops to 600 baud to send "X", then returns to 38400.
-                If gggg Mod 10 = 0 Then
+                If frame_count Mod 10 = 0 Then
                     change_rate_600()
                     SerialPort.Write("X")
                     change_rate_38400()
@@ -74,18 +73,17 @@ Partial Public Class Form2
 
 
                 ' Keeps the frame counter bounded.
-                If gggg > 100000 Then gggg = 0
+                If frame_count > 100000 Then frame_count = 0
 
-                Dim per_check_sum(0) As UInt32
-                per_check_sum(0) = 0
+                Dim per_check_sum As UInt32 = 0
 
                 ' The checksum is the low 8 bits of the sum of bytes 0–34, header included; e.g. a
                 ' sum of 0x1A3 must match a byte 35 of 0xA3.
                 For i0 As Integer = 0 To 34
-                    per_check_sum(0) = per_check_sum(0) + rec_data_buffer(i0)
+                    per_check_sum = per_check_sum + rec_data_buffer(i0)
                 Next
-                per_check_sum(0) = (per_check_sum(0) And &HFF)
-                If per_check_sum(0) <> rec_data_buffer(35) Then
+                per_check_sum = (per_check_sum And &HFF)
+                If per_check_sum <> rec_data_buffer(35) Then
                     P1_read_re.Text = "" '檢查資料是否一致-change color
                     Continue Do
                 End If
@@ -151,7 +149,6 @@ Partial Public Class Form2
                 For xx = 1 To 12
 
                     Dim b As Byte() = New Byte(1) {}
-                    Dim EAR_TMP As Byte() = New Byte(1) {}
 
                     ' Twelve 16-bit values sit at bytes 11–34: xx=1 reads bytes 11–12 and xx=12
                     ' reads bytes 33–34. BitConverter uses host byte order, which is little-endian
@@ -261,8 +258,8 @@ Partial Public Class Form2
                 P2_20.Text = rec_data_buffer(&H23)
                 TextBox1.Text = ""
 
-                ' gg counts frames already shown, so the first dump reads counter=0.
-                TextBox1.Text = TextBox1.Text & "counter=" & gg & vbCrLf
+                ' counter holds the frames already shown, so the first dump reads counter=0.
+                TextBox1.Text = TextBox1.Text & "counter=" & counter & vbCrLf
                 ' Dumps the frame ten bytes per line.
                 For aa0 As Integer = 0 To 35
                     TextBox1.Text = TextBox1.Text & rec_data_buffer(aa0).ToString & vbTab
@@ -271,8 +268,8 @@ Partial Public Class Form2
                     End If
                     Call Textbox1New()
                 Next aa0
-                gg = gg + 1
-                Label2.Text = gg.ToString
+                counter = counter + 1
+                Label2.Text = counter.ToString
             Loop
         Catch ex As Exception
 
@@ -287,9 +284,6 @@ Partial Public Class Form2
         connectBtn.Focus()
     End Sub
     Sub rec_data_25byte()
-        Dim BYTE_Counter As Integer = 0
-        Dim gggg As Integer = 0
-
         TextBox1.Text = ""
         Try
             '復接收*@*@
@@ -341,14 +335,13 @@ Partial Public Class Form2
 
             Check_Sum.Text = rec_data_buffer(&H19)          'CHECK_SUM    
 
-            Dim per_check_sum(0) As UInt32
-            per_check_sum(0) = 0
+            Dim per_check_sum As UInt32 = 0
             For i0 As Integer = 0 To 24
-                per_check_sum(0) = per_check_sum(0) + rec_data_buffer(i0)
+                per_check_sum = per_check_sum + rec_data_buffer(i0)
             Next
-            per_check_sum(0) = (per_check_sum(0) And &HFF)
+            per_check_sum = (per_check_sum And &HFF)
             ' A mismatch only reports "Fail"; the fields above already hold the received bytes.
-            If per_check_sum(0) = rec_data_buffer(25) Then
+            If per_check_sum = rec_data_buffer(25) Then
                 P1_read_re.Text = "OK"
             Else
                 P1_read_re.Text = "Fail" '檢查資料是否一致-change color
@@ -381,9 +374,9 @@ Partial Public Class Form2
     Private Sub Pro_value_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pro_value.Click
         Dim per_check_sum As UInt32
         Dim b(25) As Byte
-        Dim a2 As String
+        Dim sRecv As String
         Dim rec_byte As Integer
-        Dim aaaa As Integer
+        Dim StartTime As Integer
 
 
         Dim Tmp_string(25) As String
@@ -425,7 +418,7 @@ Partial Public Class Form2
 
         ' Any control with a validation error blocks the write and disables the button.
         For u0 = 0 To 25
-            If Tmp_string(u0).ToString <> "" Then
+            If Tmp_string(u0) <> "" Then
                 Pro_value.Enabled = False
                 MsgBox("Error setting value.Check again!")
                 Exit Sub
@@ -446,17 +439,16 @@ Partial Public Class Form2
 
         TextBox1.Text = TextBox1.Text & "Searcheing..." & vbCrLf
         ' Discards stale input so the handshake sees only fresh replies.
-        a2 = SerialPort.ReadExisting
-        a2 = ""
+        SerialPort.ReadExisting()
 
         P1_send_re.Text = ""
         P1_read_re.Text = ""
 
-        aaaa = Environment.TickCount
+        StartTime = Environment.TickCount
         ' Sends "$" every 500 ms until one read returns exactly "G"; after 6 s the link is closed
         ' and both buttons are disabled.
         Do
-            If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+            If ((Environment.TickCount - StartTime) / 1000) > 6 Then
                 PictureBox6.Image = My.Resources.v3_light_r
                 PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
                 Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
@@ -469,17 +461,14 @@ Partial Public Class Form2
             SerialPort.Write("$")
             Call TimeDelay(500)
 
-            a2 = SerialPort.ReadExisting
+            sRecv = SerialPort.ReadExisting
 
-            If a2.Length > 0 Then
-                If a2.Length > 0 Then
-                    TextBox1.Text = TextBox1.Text & a2 & vbCrLf
-                    Call Textbox1New()
-                End If
+            If sRecv.Length > 0 Then
+                TextBox1.Text = TextBox1.Text & sRecv & vbCrLf
+                Call Textbox1New()
                 System.Windows.Forms.Application.DoEvents()
-
             End If
-        Loop Until a2 = "G"
+        Loop Until sRecv = "G"
 
         ' "#R" asks the unit to receive a parameter block.
         SerialPort.Write("#R")
@@ -555,9 +544,9 @@ Partial Public Class Form2
         ' Set before the second handshake so that rec_data's loop runs once it is called. As in the
         ' first handshake, the link is closed after 6 s without "G".
         working = True
-        aaaa = Environment.TickCount
+        StartTime = Environment.TickCount
         Do
-            If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+            If ((Environment.TickCount - StartTime) / 1000) > 6 Then
                 PictureBox6.Image = My.Resources.v3_light_r
                 PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
                 Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
@@ -570,17 +559,14 @@ Partial Public Class Form2
             SerialPort.Write("$")
             Call TimeDelay(500)
 
-            a2 = SerialPort.ReadExisting
+            sRecv = SerialPort.ReadExisting
 
-            If a2.Length > 0 Then
-                If a2.Length > 0 Then
-                    TextBox1.Text = TextBox1.Text & a2 & vbCrLf
-                    Call Textbox1New()
-                End If
+            If sRecv.Length > 0 Then
+                TextBox1.Text = TextBox1.Text & sRecv & vbCrLf
+                Call Textbox1New()
                 System.Windows.Forms.Application.DoEvents()
-
             End If
-        Loop Until a2 = "G"
+        Loop Until sRecv = "G"
         ' "#" then "K" requests the live stream; 'G' (0x47) confirms it within 6 s, and only then
         ' does the link go back to 38400.
         SerialPort.Write("#")
@@ -610,8 +596,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub rec_setting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rec_setting.Click
-        Dim bb(83) As Byte
-        Dim a2 As String
+        Dim sRecv As String
 
 
         ' The first click skips the confirmation dialog; later clicks must be confirmed, and a No
@@ -638,16 +623,14 @@ Partial Public Class Form2
         ' Stops the live loop; it is set True again only after the block has been read.
         working = False
         TextBox1.Text = TextBox1.Text & "Searcheing..." & vbCrLf
-        a2 = SerialPort.ReadExisting
-
-        a2 = ""
+        SerialPort.ReadExisting()
 
         P1_send_re.Text = ""
         P1_read_re.Text = ""
-        Dim aaaa As Integer
-        aaaa = Environment.TickCount
+        Dim StartTime As Integer
+        StartTime = Environment.TickCount
         Do
-            If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+            If ((Environment.TickCount - StartTime) / 1000) > 6 Then
                 PictureBox6.Image = My.Resources.v3_light_r
                 PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
                 Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
@@ -662,17 +645,14 @@ Partial Public Class Form2
 
             ' ReadExisting does not block, so this timeout only affects later reads.
             SerialPort.ReadTimeout = 2000
-            a2 = SerialPort.ReadExisting
+            sRecv = SerialPort.ReadExisting
 
-            If a2.Length > 0 Then
-                If a2.Length > 0 Then
-                    TextBox1.Text = TextBox1.Text & a2 & vbCrLf
-                    Call Textbox1New()
-                End If
+            If sRecv.Length > 0 Then
+                TextBox1.Text = TextBox1.Text & sRecv & vbCrLf
+                Call Textbox1New()
                 System.Windows.Forms.Application.DoEvents()
-
             End If
-        Loop Until a2 = "G"
+        Loop Until sRecv = "G"
 
         ' "#S" asks the unit to send its 26-byte parameter block, which rec_data_25byte reads at
         ' 600 baud.
@@ -685,9 +665,9 @@ Partial Public Class Form2
         Call FoneBlack()
 
         working = True
-        aaaa = Environment.TickCount
+        StartTime = Environment.TickCount
         Do
-            If ((Environment.TickCount - aaaa) / 1000) > 6 Then
+            If ((Environment.TickCount - StartTime) / 1000) > 6 Then
                 PictureBox6.Image = My.Resources.v3_light_r
                 PictureBox6.BackgroundImageLayout = ImageLayout.Stretch
                 Lab_Status.Text = Lab_Status_R_str : Lab_Status.ForeColor = Color.Red
@@ -699,18 +679,15 @@ Partial Public Class Form2
 
             SerialPort.Write("$")
             Call TimeDelay(500)
-            a2 = SerialPort.ReadExisting
+            sRecv = SerialPort.ReadExisting
 
-            If a2.Length > 0 Then
-                If a2.Length > 0 Then
-                    TextBox1.Text = TextBox1.Text & a2 & vbCrLf
-                    Call Textbox1New()
-                End If
+            If sRecv.Length > 0 Then
+                TextBox1.Text = TextBox1.Text & sRecv & vbCrLf
+                Call Textbox1New()
                 System.Windows.Forms.Application.DoEvents()
-
             End If
 
-        Loop Until a2 = "G"
+        Loop Until sRecv = "G"
 
         SerialPort.Write("#")
         SerialPort.Write("K")

@@ -16,7 +16,6 @@ Partial Public Class Form2
         End If
         Try
             Dim indextmp As Short
-            Dim i As UInt32
             Dim tmp As String
 
             ' Any ComboBox2 index other than 1, including no selection, falls back to this set.
@@ -29,7 +28,6 @@ Partial Public Class Form2
             End If
 
             indextmp = 0
-            i = 0
 
             ' Keeps the text up to and including the last carriage return, so anything after the
             ' final line break is dropped before splitting.
@@ -176,7 +174,7 @@ Partial Public Class Form2
             ' 0 To 24 covers 25 fields. A line with fewer fails in this loop, before any box is
             ' changed. Extra fields are ignored.
             For i As UInt16 = 0 To 24
-                dataSep(i) = LTrim(dataSep(i).ToString)
+                dataSep(i) = LTrim(dataSep(i))
             Next
 
             ' CByte accepts only whole numbers 0 to 255. A failure partway leaves the earlier

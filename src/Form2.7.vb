@@ -30,14 +30,14 @@ Partial Public Class Form2
         ' This block runs after the numeric branch on purpose: the error was just cleared, and a
         ' range failure sets it again. In the other order, the clear would erase "Over Range.".
         Try
-            Dim aa01 As Double
+            Dim num As Double
             ' Int truncates toward negative infinity. For example, "4.9" becomes 4 and "-0.5"
             ' becomes -1. Text that is not numeric throws here. The empty catch then skips the
             ' range check and the slider update.
-            aa01 = Int(Roll_EXP_Level.Text)
+            num = Int(Roll_EXP_Level.Text)
             ' With Int truncation, the 0 to 5 range accepts "5.9" (read as 5) but rejects "-0.5"
             ' (read as -1).
-            If aa01 < 0 Or aa01 > 5 Then
+            If num < 0 Or num > 5 Then
                 ErrorProvider1.SetError(Roll_EXP_Level, "Over Range.")
                 Pro_value.Enabled = False
                 alarm05.Visible = True
@@ -65,9 +65,9 @@ Partial Public Class Form2
             alarm06.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Ele_Cmd.Text)
-            If aa01 < 30 Or aa01 > 100 Then
+            Dim num As Double
+            num = Int(Ele_Cmd.Text)
+            If num < 30 Or num > 100 Then
                 ErrorProvider1.SetError(Ele_Cmd, "Over Range.")
                 Pro_value.Enabled = False
                 alarm06.Visible = True
@@ -93,9 +93,9 @@ Partial Public Class Form2
             alarm07.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Ele_P.Text)
-            If aa01 < 30 Or aa01 > 100 Then
+            Dim num As Double
+            num = Int(Ele_P.Text)
+            If num < 30 Or num > 100 Then
                 ErrorProvider1.SetError(Ele_P, "Over Range.")
                 Pro_value.Enabled = False
                 alarm07.Visible = True
@@ -121,9 +121,9 @@ Partial Public Class Form2
             alarm08.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Ele_I.Text)
-            If aa01 < 30 Or aa01 > 100 Then
+            Dim num As Double
+            num = Int(Ele_I.Text)
+            If num < 30 Or num > 100 Then
                 ErrorProvider1.SetError(Ele_I, "Over Range.")
                 Pro_value.Enabled = False
                 alarm08.Visible = True
@@ -149,10 +149,10 @@ Partial Public Class Form2
             alarm09.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Ele_D.Text)
+            Dim num As Double
+            num = Int(Ele_D.Text)
             ' The D gains accept 0 to 100 inclusive, so 0 is a valid entry.
-            If aa01 < 0 Or aa01 > 100 Then
+            If num < 0 Or num > 100 Then
                 ErrorProvider1.SetError(Ele_D, "Over Range.")
                 Pro_value.Enabled = False
                 alarm09.Visible = True
@@ -178,10 +178,10 @@ Partial Public Class Form2
             alarm10.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Ele_EXP_Level.Text)
+            Dim num As Double
+            num = Int(Ele_EXP_Level.Text)
             ' Ele_EXP_Level shares the 0 to 5 range with Roll_EXP_Level. Its slider is slide32.
-            If aa01 < 0 Or aa01 > 5 Then
+            If num < 0 Or num > 5 Then
                 ErrorProvider1.SetError(Ele_EXP_Level, "Over Range.")
                 Pro_value.Enabled = False
                 alarm10.Visible = True
@@ -207,9 +207,9 @@ Partial Public Class Form2
             alarm11.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Yaw_Cmd.Text)
-            If aa01 < 30 Or aa01 > 100 Then
+            Dim num As Double
+            num = Int(Yaw_Cmd.Text)
+            If num < 30 Or num > 100 Then
                 ErrorProvider1.SetError(Yaw_Cmd, "Over Range.")
                 Pro_value.Enabled = False
                 alarm11.Visible = True
@@ -235,9 +235,9 @@ Partial Public Class Form2
             alarm12.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Yaw_P.Text)
-            If aa01 < 30 Or aa01 > 100 Then
+            Dim num As Double
+            num = Int(Yaw_P.Text)
+            If num < 30 Or num > 100 Then
                 ErrorProvider1.SetError(Yaw_P, "Over Range.")
                 Pro_value.Enabled = False
                 alarm12.Visible = True
@@ -263,9 +263,9 @@ Partial Public Class Form2
             alarm13.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Yaw_I.Text)
-            If aa01 < 30 Or aa01 > 100 Then
+            Dim num As Double
+            num = Int(Yaw_I.Text)
+            If num < 30 Or num > 100 Then
                 ErrorProvider1.SetError(Yaw_I, "Over Range.")
                 Pro_value.Enabled = False
                 alarm13.Visible = True
@@ -291,9 +291,9 @@ Partial Public Class Form2
             alarm14.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Yaw_D.Text)
-            If aa01 < 0 Or aa01 > 100 Then
+            Dim num As Double
+            num = Int(Yaw_D.Text)
+            If num < 0 Or num > 100 Then
                 ErrorProvider1.SetError(Yaw_D, "Over Range.")
                 Pro_value.Enabled = False
                 alarm14.Visible = True
@@ -319,10 +319,10 @@ Partial Public Class Form2
             alarm15.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Yaw_Comp.Text)
+            Dim num As Double
+            num = Int(Yaw_Comp.Text)
             ' Yaw_Comp accepts 0 to 100 inclusive, the same range as the D gains.
-            If aa01 < 0 Or aa01 > 100 Then
+            If num < 0 Or num > 100 Then
                 ErrorProvider1.SetError(Yaw_Comp, "Over Range.")
                 Pro_value.Enabled = False
                 alarm15.Visible = True
@@ -348,10 +348,10 @@ Partial Public Class Form2
             alarm16.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Hiller.Text)
+            Dim num As Double
+            num = Int(Hiller.Text)
             ' Hiller and Bell each accept 30 to 80. Their sum is also bounded further down.
-            If aa01 < 30 Or aa01 > 80 Then
+            If num < 30 Or num > 80 Then
                 ErrorProvider1.SetError(Hiller, "Over Range.")
                 Pro_value.Enabled = False
                 ' alarm16 is shared by the range failure and the pair failure, so its text is
@@ -434,9 +434,9 @@ Partial Public Class Form2
         End If
         ' Bell's checks mirror Hiller's, but failures are reported on Bell and alarm17.
         Try
-            Dim aa01 As Double
-            aa01 = Int(Bell.Text)
-            If aa01 < 30 Or aa01 > 80 Then
+            Dim num As Double
+            num = Int(Bell.Text)
+            If num < 30 Or num > 80 Then
                 ErrorProvider1.SetError(Bell, "Over Range.")
                 Pro_value.Enabled = False
                 alarm17.Text = "超出範圍"
@@ -510,10 +510,10 @@ Partial Public Class Form2
             alarm18.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(P1_t24.Text)
+            Dim num As Double
+            num = Int(P1_t24.Text)
             ' P1_t24 accepts 0 to 100 inclusive, and slide27 is its paired slider.
-            If aa01 < 0 Or aa01 > 100 Then
+            If num < 0 Or num > 100 Then
                 ErrorProvider1.SetError(P1_t24, "Over Range.")
                 Pro_value.Enabled = False
                 alarm18.Visible = True
@@ -539,11 +539,11 @@ Partial Public Class Form2
             alarm19.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Back.Text)
+            Dim num As Double
+            num = Int(Back.Text)
 
             ' Back accepts 10 to 100 inclusive.
-            If aa01 < 10 Or aa01 > 100 Then
+            If num < 10 Or num > 100 Then
                 ErrorProvider1.SetError(Back, "Over Range.")
                 Pro_value.Enabled = False
                 alarm19.Visible = True
@@ -569,10 +569,10 @@ Partial Public Class Form2
             alarm20.Visible = False
         End If
         Try
-            Dim aa01 As Double
-            aa01 = Int(Roll_Ele_Comp.Text)
+            Dim num As Double
+            num = Int(Roll_Ele_Comp.Text)
             ' Roll_Ele_Comp accepts 20 to 100 inclusive.
-            If aa01 < 20 Or aa01 > 100 Then
+            If num < 20 Or num > 100 Then
                 ErrorProvider1.SetError(Roll_Ele_Comp, "Over Range.")
                 Pro_value.Enabled = False
                 alarm20.Visible = True

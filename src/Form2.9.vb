@@ -299,8 +299,6 @@ Partial Public Class Form2
     ''' Entries 0 and 1 both recall the setting. Any other entry opens the file of that name.
     ''' </summary>
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        Dim rec As Integer = ComboBox2.SelectedIndex
-
         If ComboBox2.SelectedIndex = 0 Then
             recall_Click(sender, e)
         ElseIf ComboBox2.SelectedIndex = 1 Then
