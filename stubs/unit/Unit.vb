@@ -1,7 +1,7 @@
 ' Stand-in for the 3G gyro unit, for running the program without hardware. Written from the
-' program's own calls (Form2.4.vb connectBtn_Click, Form2.5.vb rec_data, rec_data_25byte,
-' Pro_value_Click, rec_setting_Click); it plays the unit on one end of a socat pty pair whose
-' other end the program opens as COM7. Usage: mono unit.exe <path-of-its-pty-end>
+' program's own calls (Form2.LoadAndConnect.vb connectBtn_Click, Form2.UnitTransfer.vb rec_data,
+' rec_data_25byte, Pro_value_Click, rec_setting_Click); it plays the unit on one end of a socat
+' pty pair whose other end the program opens as COM7. Usage: mono unit.exe <path-of-its-pty-end>
 Module Program
 
     ' Two streams on the same pty: the main thread reads, any thread writes under Gate.
