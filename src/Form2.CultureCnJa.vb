@@ -95,8 +95,6 @@ Partial Public Class Form2
         Open_setting.Text = My.Resources.Cn.Btn_open
         Save.Text = My.Resources.Cn.Btn_save
         net_update.Text = My.Resources.Cn.Btn_update
-        ' The size 12 is in points, the default unit for this constructor. A new Font object is
-        ' made on every call. If Consolas is not installed, GDI+ substitutes a default family.
         net_update.Font = New Font("Consolas", 12, FontStyle.Bold)
 
         ' The status texts are kept as fields. Lab_Status is relabelled only when code that picks
@@ -295,7 +293,6 @@ Partial Public Class Form2
         Tip_Yaw_I = My.Resources.Ja.Tip_Yaw_I
         Tip_Yaw_D = My.Resources.Ja.Tip_Yaw_D
         Tip_Yaw_Comp = My.Resources.Ja.Tip_Yaw_Comp
-        ' The same field-to-key renames as in Culture_Cn apply here and further down.
         Tip_Rud_Acc_2 = My.Resources.Ja.Tip_Rud_Acc_2
 
         Tip_Hiller = My.Resources.Ja.Tip_Hiller

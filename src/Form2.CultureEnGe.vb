@@ -19,8 +19,6 @@ Partial Public Class Form2
         Me.Main_Group.Tabs.Item(5).Text = My.Resources.En.Main_group_10
         Me.Main_Group.Tabs.Item(6).Text = My.Resources.En.Main_group_11
         Me.Main_1_L1.Text = My.Resources.En.Main_1_L1
-        ' Main_1_L2 is a RichTextBox, so assigning Text replaces its whole content as plain text
-        ' and drops any formatting it held.
         Me.Main_1_L2.Text = My.Resources.En.Main_1_L2
         Me.Main_7_1.Text = My.Resources.En.Main_7_1
         Me.Main_7_2.Text = My.Resources.En.Main_7_2
@@ -80,9 +78,7 @@ Partial Public Class Form2
         Me.Open_setting.Text = My.Resources.En.Btn_open
         Me.Save.Text = My.Resources.En.Btn_save
         Me.net_update.Text = My.Resources.En.Btn_update
-        ' If Consolas is not installed, the Font constructor substitutes a default family instead
-        ' of throwing, so the caption still appears in another face. The 12 pt size here and the 6
-        ' pt size in Culture_Ge must both fit the same button.
+        ' The 12 pt size here and the 6 pt size in Culture_Ge must both fit the same button.
         Me.net_update.Font = New System.Drawing.Font("Consolas", 12.0!, System.Drawing.FontStyle.Bold)
         Me.Lab_Status_R_str = My.Resources.En.Lab_Status_R
         Me.Lab_Status_Y_str = My.Resources.En.Lab_Status_Y

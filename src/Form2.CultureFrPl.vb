@@ -100,8 +100,7 @@ Partial Public Class Form2
         Main_12_4_str_0 = My.Resources.Fr.Main_12_4_str_0
         Main_12_4_str_1 = My.Resources.Fr.Main_12_4_str_1
 
-        ' Each New Font replaces the control's font every time the language is switched. The sizes
-        ' differ per language only where the texts differ in length.
+        ' The sizes differ per language only where the texts differ in length.
         connectBtn.Text = My.Resources.Fr.Btn_conn
         connectBtn.Font = New Font("Consolas", 8, FontStyle.Bold)
         Pro_value.Text = My.Resources.Fr.Btn_pro

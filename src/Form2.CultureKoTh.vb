@@ -93,8 +93,7 @@ Partial Public Class Form2
         Me.Open_setting.Text = My.Resources.Ko.Btn_open
         Me.Save.Text = My.Resources.Ko.Btn_save
         Me.net_update.Text = My.Resources.Ko.Btn_update
-        ' Each call creates a new Font object for the button. Consolas 12 bold is the same in both
-        ' languages.
+        ' Consolas 12 bold is the same in both languages.
         Me.net_update.Font = New System.Drawing.Font("Consolas", 12, FontStyle.Bold)
 
         ' Lab_Status gets no text here, only these stored strings. Whatever it shows now stays in

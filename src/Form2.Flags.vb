@@ -41,14 +41,10 @@ Partial Public Class Form2
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            ' Components are disposed only on an explicit Dispose call, not when called from the
-            ' finalizer, where other managed objects may already be gone.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' Runs in Finally so the base form still releases its handle and resources even if
-            ' disposing the components throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

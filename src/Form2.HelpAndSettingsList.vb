@@ -4,13 +4,6 @@ Imports System.Threading.Thread
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    '----- file name----'
-    '-----Main_12_string------'
-    '-----Main_1&tab-----'
-    '-----Tip And MsgBox-----'
-
-    '-----Tip_3g-----'
-
     ''' <summary>
     ''' The preview depends on the exact box text. Text other than these two characters leaves
     ''' PictureBox2 showing its current image.

@@ -169,7 +169,6 @@ Partial Public Class Form2
         P3box_flg = Not P3box_flg
         If P3box_flg = False Then
             PictureBox3.BackgroundImage = My.Resources._on
-            ' The integer becomes the text "1" by implicit conversion.
             P1_t03.Text = 1
             slide_Piro_Opt.Appearance.BackColor = Color.DodgerBlue
             slide_Piro_Opt.Appearance.BackColor2 = Color.MidnightBlue

@@ -184,9 +184,8 @@ Partial Public Class Form2
                                 slide_Ele_Rate.Value = yy * -1
                             End If
                         Case 3  ' 尾螺旋漿
-                            ' 1200 / 10 is the Double 120, stored into the Short as 120.
-                            If yy >= 1200 / 10 Then yy = 1200 / 10
-                            If yy <= -1200 / 10 Then yy = -1200 / 10
+                            If yy >= 120 Then yy = 120
+                            If yy <= -120 Then yy = -120
                             move1.Text = yy
 
                             If CheckBox4.Checked = False Then
@@ -204,22 +203,22 @@ Partial Public Class Form2
                                 slide_Yaw_Rate.Value = yy * -1
                             End If
                         Case 5   'x1
-                            If yy >= 1200 / 10 Then yy = 1200 / 10
+                            If yy >= 120 Then yy = 120
                             If yy <= 0 Then yy = 0
                             Yaw_Dly.Text = yy    'X1
                             slide_Yaw_Dly.Value = yy
                         Case 6 'x2
-                            If yy >= 1200 / 10 Then yy = 1200 / 10
+                            If yy >= 120 Then yy = 120
                             If yy <= 0 Then yy = 0
                             Ele_Limit.Text = yy    'X2
                             slide_Ele_Limit.Value = yy
                         Case 7 'x3
-                            If yy >= 1200 / 10 Then yy = 1200 / 10
+                            If yy >= 120 Then yy = 120
                             If yy <= 0 Then yy = 0
                             Ail_Limit.Text = yy    'X3
                             slide_Ail_Limit.Value = yy
                         Case 8 'x4
-                            If yy >= 1200 / 10 Then yy = 1200 / 10
+                            If yy >= 120 Then yy = 120
                             If yy <= 0 Then yy = 0
                             Yaw_Rlimit.Text = yy   'X4
                             slide_Yaw_Rlimit.Value = yy
@@ -228,7 +227,7 @@ Partial Public Class Form2
                             ' -120..0.
                             yy = yy * -1
                             If yy >= 0 Then yy = 0
-                            If yy <= -1200 / 10 Then yy = -1200 / 10
+                            If yy <= -120 Then yy = -120
                             Yaw_LLimit.Text = yy    'X5
                             slide_Yaw_LLimit.Value = yy
                         Case 10 'X6
@@ -246,7 +245,7 @@ Partial Public Class Form2
                             Ele_Gain.Text = yy   'X7
                             slide_Ele_Gain.Value = yy
                         Case 12 'X8
-                            If yy >= 1200 / 10 Then yy = 1200 / 10
+                            If yy >= 120 Then yy = 120
                             If yy <= 0 Then yy = 0
                             Yaw_Gain.Text = yy   'X8
                             slide_Yaw_Gain.Value = yy

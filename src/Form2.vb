@@ -11,10 +11,6 @@ Partial Public Class Form2
     Friend WithEvents alarm06 As System.Windows.Forms.Label
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents net_update As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Controls on the shared controls page appear on every tab of Main_Group. Controls on an
-    ''' UltraTabPageControl appear only on that one tab.
-    ''' </summary>
     Friend WithEvents Main_Group As Infragistics.Win.UltraWinTabControl.UltraTabControl
     Friend WithEvents UltraTabSharedControlsPage2 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents UltraTabPageControl12 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -89,10 +85,6 @@ Partial Public Class Form2
     Friend WithEvents Main_9_3 As System.Windows.Forms.Label
     Friend WithEvents Main_9_2 As System.Windows.Forms.Label
     Friend WithEvents Main_9_1 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A control's Infragistics tooltip is reached through GetUltraToolTip on this manager. The
-    ''' Tip_ strings are plain text and show nothing until assigned there.
-    ''' </summary>
     Friend WithEvents UltraToolTipManager1 As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
     Friend WithEvents Pic_led01 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic_led03 As System.Windows.Forms.PictureBox
@@ -111,64 +103,25 @@ Partial Public Class Form2
     Friend WithEvents Main_1_L2 As System.Windows.Forms.RichTextBox
     Friend WithEvents Main_1_L1 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' These start as 0 and Nothing. SerialPort rejects a BaudRate of 0, DataBits outside 5 to 8
-    ''' and StopBits.None, which is the enum's 0, with ArgumentOutOfRangeException. All of them need
-    ''' real values before they are copied onto the port. Parity 0 is Parity.None, which the port
-    ''' accepts.
-    ''' </summary>
     Private mBaudRate As Integer
     Private mParity As System.IO.Ports.Parity
     Private mDataBit As Integer
     Private mStopbit As System.IO.Ports.StopBits
     Private mPortName As String
 
-    ''' <summary>
-    ''' Dim at class level declares a Private field, the same as the Private members above. String
-    ''' fields start as Nothing. VB's = operator and Len accept Nothing without error, but member
-    ''' calls such as .Split, .Trim or .Length throw NullReferenceException. String.IsNullOrEmpty
-    ''' covers both cases.
-    ''' </summary>
     Dim fname As String
     Dim com_str As String
-    ''' <summary>
-    ''' Array fields of this form are Nothing until assigned. Reading Length, an element or UBound
-    ''' throws, so a read that can come before the array is filled has to test for Nothing first.
-    ''' </summary>
     Dim recall_dataSep() As String
     Dim instring() As String
-    ''' <summary>
-    ''' Nothing until a FileInfo is created. FileInfo caches the file's attributes when they are
-    ''' first read, so Exists and Length can be stale after the file changes on disk until Refresh
-    ''' is called.
-    ''' </summary>
     Dim getInfo As System.IO.FileInfo
     Dim file_na As String
-    ''' <summary>
-    ''' UInt16 holds 0 to 65535. VB checks integer overflow unless the project turns that off, so
-    ''' 65535 + 1 throws OverflowException instead of wrapping to 0. A total that has to wrap needs
-    ''' a wider type and a mask such as And &amp;HFFFF.
-    ''' </summary>
     Dim sum As UInt16
 
     Dim saFilePathArray() As String
-    ''' <summary>
-    ''' Protected makes this the only field of the form that a derived form can see. The other
-    ''' fields here are Private or Public.
-    ''' </summary>
     Protected m_hPort As Integer
 
-    ''' <summary>
-    ''' Also unsigned 16-bit. Under the same overflow checks, going below 0 throws, so a countdown
-    ''' must stop at 0 and a sum must stay at or under 65535.
-    ''' </summary>
     Private check_update As UInt16
 
-    ''' <summary>
-    ''' These text fields are Public so code outside this form can set the text for each language.
-    ''' Each one starts as Nothing. Assigned to a control's Text, Nothing shows as blank, so every
-    ''' field needs a value in every language before it is shown.
-    ''' </summary>
     Public Main_12_1_str_0 As String
     Public Main_12_1_str_1 As String
     Public Main_12_2_str_0 As String
