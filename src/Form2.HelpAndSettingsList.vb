@@ -147,7 +147,7 @@ Partial Public Class Form2
     ''' found. A folder that does not exist makes GetFiles throw, and that exception reaches the
     ''' caller.
     ''' </summary>
-    Private Sub subGetFolderAllImageFileName(ByVal FolderPath As String, ByRef tmpStrArray() As String)
+    Private Sub subGetFolderAllTxtFileName(ByVal FolderPath As String, ByRef tmpStrArray() As String)
         Dim i As Integer
         Dim fileExtention As String
 
@@ -202,7 +202,7 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub ComboBox2_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick, ComboBox2.MouseUp
 
-        Call subGetFolderAllImageFileName(file_na, saFilePathArray)
+        Call subGetFolderAllTxtFileName(file_na, saFilePathArray)
 
         Dim Flg_chk_click_file As Boolean
         Dim k As Int16 = 0
@@ -238,7 +238,7 @@ Partial Public Class Form2
 
         ' Second pass: the folder is scanned again and every listed entry with no matching file is
         ' removed.
-        Call subGetFolderAllImageFileName(file_na, saFilePathArray)
+        Call subGetFolderAllTxtFileName(file_na, saFilePathArray)
         If flg_file_exit = True Then
             Dim sfname(saFilePathArray.Length - 1) As String
             k = 0

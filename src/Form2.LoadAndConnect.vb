@@ -119,7 +119,7 @@ Partial Public Class Form2
         getInfo = My.Computer.FileSystem.GetFileInfo("3G V3.0.exe")
         file_na = "C:\My_setting"
 
-        subGetFolderAllImageFileName(file_na, saFilePathArray)
+        subGetFolderAllTxtFileName(file_na, saFilePathArray)
 
         If flg_file_exit = True Then
 
